@@ -81,4 +81,8 @@ Partial Class book_note
     Friend WithEvents ToolBar1 As System.Windows.Forms.ToolBar
     Friend WithEvents ToolBarfirst As System.Windows.Forms.ToolBarButton
     Friend WithEvents ToolBarpreview As System.Windows.Forms.ToolBarButton
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+    End Sub
 End Class

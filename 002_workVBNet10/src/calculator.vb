@@ -42,7 +42,7 @@ Public Class calculator
         ListBox1.Top = CalcField.Top + (CalcBS.Top + CalcBS.Height - CalcField.Top) / 2 - ListBox1.Height / 2
         ListBox1.Left = CalcCan.Left + CalcCan.Width + Calc6.Left * (5.0 / 4)
     End Sub
-    Private Sub calculator_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub calculator_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
 
         ListBox1.Items.Clear()
         FirstFlag = True

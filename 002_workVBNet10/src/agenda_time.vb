@@ -1,0 +1,3 @@
+Public Class agenda_time
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class book_search
+    Inherits System.Windows.Forms.Form
+End Class
