@@ -9,7 +9,7 @@ Partial Public Class agenda
     ''' Load handler: sizes the panels, lines up the 24 rows in each column, loads the data, then
     ''' shows the current date's appointments.
     ''' </summary>
-    Private Sub agenda_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub agenda_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PanelA1.Width = PanelA2.Width
         PanelA.Height = PBox1.Height
         PanelA1.Height = PBox1.Height

@@ -1,3 +1,16 @@
 Public Class agenda_time
-    Inherits System.Windows.Forms.Form
+
+    Private Sub Btn_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_ok.Click
+        ' The time is kept as text in the form the ontime column holds, e.g. "09:30 AM".
+        appoint_time = Format(DateTimePicker1.Value, "hh:mm tt")
+        time_flag = True
+        Me.Close()
+        fagenda_appoint.sub_timeok()
+    End Sub
+
+    Private Sub Btn_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_cancel.Click
+        time_flag = False
+        Me.Close()
+    End Sub
+
 End Class
