@@ -259,7 +259,7 @@ Partial Public Class agenda
                         Nechk = True
                     End If
                 Next i
-                If Nechk = True Then new_serialno = x
+                new_serialno = x
         End Select
     End Sub
 
@@ -497,9 +497,8 @@ Partial Public Class agenda
 
     Sub afteredit_appoint()
         If appoint_flag = True Then
-            ' current_date is taken from appoint_date as the dialog left it, so the match and the
-            ' reload below use that day.
-            current_date = Format(appoint_date, "M/d/yyyy")
+            ' The row is looked up on the day it was opened on (current_date); current_date takes
+            ' the date chosen in the dialog only for the update and the reload.
             If Agendadset1.Tables("agenda").Rows.Count > 0 Then
                 Dim i As Integer
                 For i = 0 To Agendadset1.Tables("agenda").Rows.Count - 1
@@ -508,7 +507,7 @@ Partial Public Class agenda
                     If Trim(CType(Agendadset1.Tables("agenda").Rows(i).Item("entry_type"), String)) = "A" _
                         And Agendadset1.Tables("agenda").Rows(i).Item("serialno") = appoint_order _
                         And Trim(Format(Agendadset1.Tables("agenda").Rows(i).Item("ondate"), "M/d/yyyy")) = Trim(Format(Convert.ToDateTime(current_date), "M/d/yyyy")) Then
-                        Sub_Update1("edit_appointment", i) : LoadDataSet() : load_value(current_date) : Exit For
+                        current_date = Format(appoint_date, "M/d/yyyy") : Sub_Update1("edit_appointment", i) : LoadDataSet() : load_value(current_date) : Exit For
                     End If
                 Next i
             End If

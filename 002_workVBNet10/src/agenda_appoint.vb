@@ -144,7 +144,6 @@ Public Class agenda_appoint
     Private Sub sub_load(ByVal v_field As String, ByVal v_fieldname As String)
         Dim v_where As String = ""
         Dim v_val As Integer
-        cmbbookid.Items.Clear()
         Select Case v_field
             Case "name"
                 v_where = " WHERE (Trim(name) <> '')"
@@ -152,6 +151,8 @@ Public Class agenda_appoint
                 ' once. Blank names are left out.
                 vSelect = New OleDbCommand("SELECT DISTINCT Trim(name) AS vname FROM book" & v_where & "  ORDER BY Trim(name)")
             Case "first"
+                cmbfirst_father.Items.Clear()
+                cmbbookid.Items.Clear()
                 v_where = " WHERE (name = ?)"
                 vSelect = New OleDbCommand("SELECT bookid, name, first_name, father_name FROM book" & v_where & "  ORDER BY first_name, father_name")
                 ' OLE DB binds "?" markers by position, so the order of the parameters matters,
@@ -308,9 +309,8 @@ Public Class agenda_appoint
                     Case "task_appoint"
                         sub_Full("A", DateTimePicker1.Value)
                         ' sub_Full has just replaced vDset, so this counts that date's "A" rows.
-                        ' Count - 1 >= 24 means 25 or more rows, e.g. 25 rows gives 24 >= 24 and
-                        ' the save is refused.
-                        If vDset.Tables("agenda").Rows.Count - 1 >= 24 Then
+                        ' 24 or more rows means the day is full and the save is refused.
+                        If vDset.Tables("agenda").Rows.Count >= 24 Then
                             v_choice = MsgBox("to save this appointment, change the current date - " & Format(appoint_date, "M/d/yyyy") & "    ", MsgBoxStyle.YesNo + MsgBoxStyle.Information + MsgBoxStyle.DefaultButton2, Title)
                             ' Yes keeps the dialog open so the date can be changed. No abandons it
                             ' through sub_cancel.
@@ -331,9 +331,9 @@ Public Class agenda_appoint
                         End If
                     Case "new"
                         sub_Full("A", DateTimePicker1.Value)
-                        ' Same 25-row limit as the task move, checked on the date now in the
+                        ' Same 24-row limit as the task move, checked on the date now in the
                         ' picker, not on appoint_date.
-                        If vDset.Tables("agenda").Rows.Count - 1 >= 24 Then
+                        If vDset.Tables("agenda").Rows.Count >= 24 Then
                             v_choice = MsgBox("to save this appointment, change the current date - " & Format(appoint_date, "M/d/yyyy") & "    ", MsgBoxStyle.YesNo + MsgBoxStyle.Information + MsgBoxStyle.DefaultButton2, Title)
                             If v_choice = MsgBoxResult.Yes Then
                                 Exit Sub
@@ -374,11 +374,11 @@ Public Class agenda_appoint
     Private Sub sub_Full(ByVal v_entry_type As String, ByVal v_date As Date)
         Dim v_where As String = ""
         Dim v_day, v_month, v_year As String
-        v_day = Str(v_date.Day)
-        v_month = Str(v_date.Month)
-        v_year = Str(v_date.Year)
-        ' Str puts a leading space before non-negative numbers, so day 5 becomes " 5". The filter
-        ' only matches ondate_d, ondate_m and ondate_y values stored in that same form.
+        v_day = Format(v_date, "dd")
+        v_month = Format(v_date, "MM")
+        v_year = Format(v_date, "yyyy")
+        ' Two-digit day and month and a four-digit year, the form ondate_d, ondate_m and ondate_y
+        ' are stored in.
         v_where = " WHERE (entry_type = '" & Trim(v_entry_type) & "') AND (ondate_d = '" & v_day & "') AND (ondate_m = '" & v_month & "') AND (ondate_y = '" & v_year & "')"
         vSelect = New OleDbCommand("SELECT entry_type, ondate, ondate_d, ondate_m, ondate_y FROM agenda" & v_where & "  ORDER BY serialno")
         vDaa = New OleDbDataAdapter(vSelect)
