@@ -49,7 +49,7 @@ Public Class mainform
         Lrbt.Visible = True
         ltimer.Visible = True
         'end buttons panel
-        current_path = "C:\work_VBNet_10"
+        current_path = System.IO.Path.GetDirectoryName(GetType(mainform).Assembly.Location)
         flg_close = True
     End Sub
     Private Sub mainform_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing

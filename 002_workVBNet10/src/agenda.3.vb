@@ -4,7 +4,7 @@ Partial Class agenda
     ''' <summary>
     ''' Builds the four OLE DB commands that read, insert, delete and update agenda rows.
     ''' OleDbICommand, OleDbDCommand and OleDbUCommand are only given text and parameters here, so
-    ''' they must already exist before this runs; only the select command is created in this method.
+    ''' they are created with the form (agenda.vb); only the select command is created in this method.
     ''' All four share the one dbConnection object.
     ''' </summary>
     Private Sub daDataAdapter()

@@ -23,9 +23,9 @@ Partial Public Class agenda
       "Data Source=C:\work_VBNet_10\work_VBNet_10\data\work_VBNet.mdb;" & _
       "Persist Security Info=True"
 
-    Protected connectionString As String
+    Protected connectionString As String = OleDbConnectionString
     '   ++++++++++++++++++++++++++++++++Déclaration des variables +++++++++++++++++++++++++++++++++++++++++++++
-    Private dbConnection As OleDbConnection
+    Private dbConnection As New OleDbConnection(connectionString)
     ''' <summary>
     ''' With the Jet provider, OleDb commands bind ? placeholders by position, not by name.
     ''' Parameters must be added in the same order the placeholders appear in the SQL text.
@@ -45,9 +45,9 @@ Partial Public Class agenda
     ''' late bound. That compiles only with Option Strict Off, and a misspelt member or a wrong
     ''' object type fails at run time instead of at build time.
     ''' </summary>
-    Private OleDbICommand As Object
-    Private OleDbUCommand As Object
-    Private OleDbDCommand As Object
+    Private OleDbICommand As Object = New OleDbCommand
+    Private OleDbUCommand As Object = New OleDbCommand
+    Private OleDbDCommand As Object = New OleDbCommand
     ''' <summary>
     ''' This is Nothing until an instance is created, and Fill needs an instance to load into.
     ''' </summary>

@@ -11,20 +11,19 @@ Partial Public Class agenda
         ' runs. The picture box then keeps whatever image it had before, so a row reused for
         ' another task can still show the earlier task's icon.
         If vdset1.Tables("agenda").Rows(v_vrec).Item("taskprirority") = "H" Then
-            ' current_path must not end in a backslash, because each relative path here already
-            ' starts with one. Image.FromFile throws if the bitmap file is missing. It also keeps
-            ' the file locked for as long as the loaded image is alive.
-            v_PictureBox.Image = Image.FromFile(current_path + "\work_VBNet_10\pic\p_high.bmp")
+            ' Image.FromFile throws if the bitmap file is missing. It also keeps the file locked for
+            ' as long as the loaded image is alive.
+            v_PictureBox.Image = Image.FromFile(System.IO.Path.Combine(current_path, "work_VBNet_10", "pic", "p_high.bmp"))
         End If
         ' These are separate If blocks, not ElseIf. One value can equal only one of the three
         ' letters, so at most one image is loaded per call.
         If vdset1.Tables("agenda").Rows(v_vrec).Item("taskprirority") = "N" Then
-            v_PictureBox.Image = Image.FromFile(current_path + "\work_VBNet_10\pic\p_normal.bmp")
+            v_PictureBox.Image = Image.FromFile(System.IO.Path.Combine(current_path, "work_VBNet_10", "pic", "p_normal.bmp"))
         End If
         ' Each check reads the same cell again. A new priority letter needs its own block here and
         ' its own bitmap in the pic folder.
         If vdset1.Tables("agenda").Rows(v_vrec).Item("taskprirority") = "L" Then
-            v_PictureBox.Image = Image.FromFile(current_path + "\work_VBNet_10\pic\p_low.bmp")
+            v_PictureBox.Image = Image.FromFile(System.IO.Path.Combine(current_path, "work_VBNet_10", "pic", "p_low.bmp"))
         End If
     End Sub
     ''' <summary>

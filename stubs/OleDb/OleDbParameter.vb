@@ -20,7 +20,7 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal srcColumn As String)
-            Me.New(name, dataType, size, ParameterDirection.Input, True, 0, 0, srcColumn, DataRowVersion.Current, Nothing)
+            Me.New(name, dataType, size, ParameterDirection.Input, False, 0, 0, srcColumn, DataRowVersion.Current, Nothing)
         End Sub
 
         Public Sub New(ByVal parameterName As String, ByVal vtype As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal srcColumn As String, ByVal srcVersion As DataRowVersion, ByVal value As Object)
@@ -33,8 +33,6 @@ Namespace Global.System.Data.OleDb
             Me.Size = size
             Me.Direction = direction
             Me.IsNullable = isNullable
-            Me.Precision = precision
-            Me.Scale = scale
             SourceColumn = srcColumn
             SourceVersion = srcVersion
             Me.Value = value
@@ -45,8 +43,6 @@ Namespace Global.System.Data.OleDb
         Public Overrides Property Direction As ParameterDirection
         Public Overrides Property IsNullable As Boolean
         Public Overrides Property ParameterName As String
-        Public Overrides Property Precision As Byte
-        Public Overrides Property Scale As Byte
         Public Overrides Property Size As Integer
         Public Overrides Property SourceColumn As String
         Public Overrides Property SourceColumnNullMapping As Boolean
