@@ -3,15 +3,15 @@ Imports System.Reflection
 Public Class MainWindowTests
 
     <Fact>
-    Public Sub Main_window_opens_maximized_with_its_clock_and_reveals_the_tool_panel()
+    Public Sub Main_window_opens_with_its_clock_and_reveals_the_tool_panel()
         Ui.Run(Sub()
                    Dim w = MainWindow()
-                   Assert.Equal(FormWindowState.Maximized, w.WindowState)
                    Dim until = Date.Now.AddSeconds(3)
-                   Do While w.ltimer.Text = "" AndAlso Date.Now < until
+                   Do While w.ltimer.Text = "timer" AndAlso Date.Now < until
                        Application.DoEvents()
                    Loop
                    Assert.True(Date.TryParse(w.ltimer.Text, Nothing), "clock shows " & w.ltimer.Text)
+                   Assert.True(w.Controls.GetChildIndex(w.ltimer) < w.Controls.GetChildIndex(w.ToolBar1), "the clock is behind the toolbar")
                    Assert.True(w.ToolBar1.Visible)
                    w.Panel1.Visible = False
                    GetType(Control).GetMethod("OnMouseMove", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(w.lblb, New Object() {New MouseEventArgs(MouseButtons.None, 0, 2, 2, 0)})

@@ -73,6 +73,8 @@ Public Module Ui
                         timer.Stop()
                         timer.Dispose()
                         Try
+                            f.Activate()
+                            Application.DoEvents()
                             answer(f)
                         Catch ex As Exception
                             failures.Add(ex)

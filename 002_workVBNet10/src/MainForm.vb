@@ -48,6 +48,7 @@ Public Class mainform
         Pic_about.Top = Pic_intro.Top + Pic_intro.Height + a
         Lrbt.Visible = True
         ltimer.Visible = True
+        ltimer.BringToFront()
         'end buttons panel
         current_path = System.IO.Path.GetDirectoryName(GetType(mainform).Assembly.Location)
         flg_close = True
