@@ -2,7 +2,6 @@
 ' implemented (Mono): the .mdb file named by Data Source is an SQLite database, opened through
 ' Mono.Data.Sqlite. The drive and first folder of the Data Source (C:\work_VBNet_10) stand for
 ' the program's own folder; a missing database is created from work_VBNet.sql beside it.
-Imports System.Collections.Generic
 Imports System.Data.Common
 Imports System.IO
 Imports Mono.Data.Sqlite

@@ -1,6 +1,5 @@
 ' Stand-in for the Jet OLE DB provider's OleDbParameterCollection (see OleDbConnection.vb): the
 ' parameters of one command, in the order of its ? markers.
-Imports System.Collections.Generic
 Imports System.Data.Common
 
 Namespace Global.System.Data.OleDb
