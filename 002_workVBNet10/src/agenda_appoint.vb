@@ -75,7 +75,8 @@ Public Class agenda_appoint
                 ' the combos.
                 sub_info(False)
             Case "task_appoint"
-                fagenda_task.Close()
+                ' Hide, not Close: Close disposes the shared task dialog, which is not showing here.
+                fagenda_task.Hide()
                 Me.Text = "new appointment - task moved ..."
                 sub_nullovalue()
                 DateTimePicker1.Value = appoint_date
