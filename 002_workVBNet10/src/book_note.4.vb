@@ -529,7 +529,7 @@ LblNothing:
         If response = MsgBoxResult.Yes Then
             Panel_photo.BorderStyle = BorderStyle.FixedSingle
             ' Disposing before clearing releases the file that FromFile holds open.
-            Pic_photo.Image.Dispose()
+            If Pic_photo.Image IsNot Nothing Then Pic_photo.Image.Dispose()
             Pic_photo.Image = Nothing
             editphoto_photo.Text = ""
             Btnphoto_del.Enabled = False
@@ -670,14 +670,12 @@ LblNothing:
         Dim myrow As Integer
 
         ' This counts the stored rows with the same name, original first name and father name.
-        ' Count minus one is appended to editoriginalfirst_name, and Trim drops the leading space
-        ' that Str adds. For example, two matching "Ann" rows give Count 2, so the first name
-        ' becomes "Ann1".
-        If vdset1.Tables("book").Rows.Count >= 1 Then
+        ' For a record being added, count minus one is appended to the first name entered, and
+        ' Trim drops the leading space that Str adds. For example, two matching "Ann" rows give
+        ' Count 2, so the first name becomes "Ann1".
+        If (mbaddflag = True) And (vdset1.Tables("book").Rows.Count >= 1) Then
             myrow = vdset1.Tables("book").Rows.Count - 1
-            ' editoriginalfirst_name still holds the value from before this save here; sub_Update
-            ' sets it to the combo value only after this call returns.
-            editfirst_name.Text = Trim(editoriginalfirst_name.Text) & Trim(Str(myrow))
+            editfirst_name.Text = v_first & Trim(Str(myrow))
         End If
     End Sub
     Public Sub UpdateDataSet()
@@ -747,7 +745,37 @@ LblNothing:
         lboperation.Text = "search operation"
     End Sub
     Private Sub sub_print()
+        Try
+            Dim vdocument As New System.Drawing.Printing.PrintDocument
+            vdocument.DocumentName = "book note"
+            AddHandler vdocument.PrintPage, AddressOf sub_printpage
+            ' Print goes to the default printer without a dialog.
+            vdocument.Print()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Draws the record shown, one field a line with its label, on a single page.
+    ''' </summary>
+    Private Sub sub_printpage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        Dim vlabels() As Control = {lblname, lblfirst_name, lblfather_name, lblbirth, lblsex, lblcivil_status, lblfunction, TabPage1, TabPage2, _
+                                    lblpost_office_box, lblcity, lblcountry, lblhomephone, lblworkphone, lblmobilephone, lblalternativePhone, lblfax, lblemail, lblweb}
+        Dim vboxes() As TextBox = {editname, editfirst_name, editfather_name, editbirth, editsex, editcivil_status, editfunction, editaddress1, editaddress2, _
+                                   editpost_office_box, editcity, editcountry, edithomephone, editworkphone, editmobilephone, editalternativePhone, editfax, editemail, editweb}
+        Dim vfont As New Font("Arial", 11)
+        Dim vtop As Single = e.MarginBounds.Top
+        Dim vline As String
+        Dim i As Integer
 
+        e.Graphics.DrawString(Me.Text, New Font("Arial", 14, FontStyle.Bold), Brushes.Black, e.MarginBounds.Left, vtop)
+        vtop = vtop + 40
+        For i = 0 To vboxes.Length - 1
+            vline = vlabels(i).Text & " : " & Trim(vboxes(i).Text)
+            e.Graphics.DrawString(vline, vfont, Brushes.Black, New RectangleF(e.MarginBounds.Left, vtop, e.MarginBounds.Width, e.MarginBounds.Bottom - vtop))
+            vtop = vtop + e.Graphics.MeasureString(vline, vfont, e.MarginBounds.Width).Height + 4
+        Next
+        e.HasMorePages = False
     End Sub
 
     Private Sub editbirth_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles editbirth.TextChanged
