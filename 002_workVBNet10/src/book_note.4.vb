@@ -681,6 +681,7 @@ LblNothing:
     Public Sub UpdateDataSet()
 
         Dim ChangedRecords As Global.work_VBNet_10.book_dset = New Global.work_VBNet_10.book_dset
+        Dim vposition As Integer
 
         ' EndCurrentEdit pushes pending text box edits into the row; otherwise GetChanges would
         ' not see them.
@@ -697,6 +698,11 @@ LblNothing:
                 ' its pending changes.
                 book_dset1.Merge(ChangedRecords)
                 book_dset1.AcceptChanges()
+                ' The adapter does not bring back the bookid the database gave an added row, so the
+                ' rows are read again, at the same position, for a later save to find that row.
+                vposition = Me.BindingContext(book_dset1, "book").Position
+                LoadDataSet1()
+                Me.BindingContext(book_dset1, "book").Position = vposition
             Catch ex As System.Exception
                 Throw ex
             End Try

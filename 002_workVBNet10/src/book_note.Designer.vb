@@ -418,7 +418,7 @@ Partial Class book_note
         '
         'editname
         '
-        Me.editname.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.name"))
+        Me.editname.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.name", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editname.Location = New System.Drawing.Point(100, 8)
         Me.editname.Size = New System.Drawing.Size(200, 20)
         Me.editname.Name = "editname"
@@ -441,7 +441,7 @@ Partial Class book_note
         '
         'editfirst_name
         '
-        Me.editfirst_name.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.first_name"))
+        Me.editfirst_name.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.first_name", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editfirst_name.Location = New System.Drawing.Point(100, 34)
         Me.editfirst_name.Size = New System.Drawing.Size(200, 20)
         Me.editfirst_name.Name = "editfirst_name"
@@ -464,7 +464,7 @@ Partial Class book_note
         '
         'editfather_name
         '
-        Me.editfather_name.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.father_name"))
+        Me.editfather_name.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.father_name", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editfather_name.Location = New System.Drawing.Point(100, 60)
         Me.editfather_name.Size = New System.Drawing.Size(200, 20)
         Me.editfather_name.Name = "editfather_name"
@@ -488,7 +488,9 @@ Partial Class book_note
         '
         'DateTime_birth
         '
-        Me.DateTime_birth.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.book_dset1, "book.birth"))
+        Me.DateTime_birth.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.book_dset1, "book.birth", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged, Date.Today))
+        Me.DateTime_birth.CustomFormat = " M/ d/ yyyy"
+        Me.DateTime_birth.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateTime_birth.Location = New System.Drawing.Point(100, 86)
         Me.DateTime_birth.Size = New System.Drawing.Size(200, 20)
         Me.DateTime_birth.Name = "DateTime_birth"
@@ -512,7 +514,7 @@ Partial Class book_note
         '
         'editsex
         '
-        Me.editsex.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.sex"))
+        Me.editsex.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.sex", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editsex.Location = New System.Drawing.Point(100, 112)
         Me.editsex.Size = New System.Drawing.Size(200, 20)
         Me.editsex.Name = "editsex"
@@ -535,7 +537,7 @@ Partial Class book_note
         '
         'editcivil_status
         '
-        Me.editcivil_status.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.civil_status"))
+        Me.editcivil_status.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.civil_status", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editcivil_status.Location = New System.Drawing.Point(404, 8)
         Me.editcivil_status.Size = New System.Drawing.Size(130, 20)
         Me.editcivil_status.Name = "editcivil_status"
@@ -551,7 +553,7 @@ Partial Class book_note
         '
         'editfunction
         '
-        Me.editfunction.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.function"))
+        Me.editfunction.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.function", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editfunction.Location = New System.Drawing.Point(404, 34)
         Me.editfunction.Size = New System.Drawing.Size(130, 20)
         Me.editfunction.Name = "editfunction"
@@ -559,37 +561,33 @@ Partial Class book_note
         '
         'editoriginalfirst_name
         '
-        Me.editoriginalfirst_name.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.originalfirst_name"))
-        Me.editoriginalfirst_name.Location = New System.Drawing.Point(404, 60)
+        Me.editoriginalfirst_name.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.originalfirst_name", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.editoriginalfirst_name.Location = New System.Drawing.Point(404, -20)
         Me.editoriginalfirst_name.Size = New System.Drawing.Size(130, 20)
-        Me.editoriginalfirst_name.Visible = False
         Me.editoriginalfirst_name.Name = "editoriginalfirst_name"
         Me.editoriginalfirst_name.TabIndex = 13
         '
         'editbirth_d
         '
-        Me.editbirth_d.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.birth_d"))
-        Me.editbirth_d.Location = New System.Drawing.Point(404, 60)
+        Me.editbirth_d.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.birth_d", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.editbirth_d.Location = New System.Drawing.Point(404, -20)
         Me.editbirth_d.Size = New System.Drawing.Size(130, 20)
-        Me.editbirth_d.Visible = False
         Me.editbirth_d.Name = "editbirth_d"
         Me.editbirth_d.TabIndex = 14
         '
         'editbirth_m
         '
-        Me.editbirth_m.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.birth_m"))
-        Me.editbirth_m.Location = New System.Drawing.Point(404, 60)
+        Me.editbirth_m.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.birth_m", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.editbirth_m.Location = New System.Drawing.Point(404, -20)
         Me.editbirth_m.Size = New System.Drawing.Size(130, 20)
-        Me.editbirth_m.Visible = False
         Me.editbirth_m.Name = "editbirth_m"
         Me.editbirth_m.TabIndex = 15
         '
         'editbirth_y
         '
-        Me.editbirth_y.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.birth_y"))
-        Me.editbirth_y.Location = New System.Drawing.Point(404, 60)
+        Me.editbirth_y.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.birth_y", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.editbirth_y.Location = New System.Drawing.Point(404, -20)
         Me.editbirth_y.Size = New System.Drawing.Size(130, 20)
-        Me.editbirth_y.Visible = False
         Me.editbirth_y.Name = "editbirth_y"
         Me.editbirth_y.TabIndex = 16
         '
@@ -630,7 +628,7 @@ Partial Class book_note
         '
         'editphoto_photo
         '
-        Me.editphoto_photo.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.Photo"))
+        Me.editphoto_photo.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.Photo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editphoto_photo.Location = New System.Drawing.Point(4, 116)
         Me.editphoto_photo.Size = New System.Drawing.Size(130, 20)
         Me.editphoto_photo.Name = "editphoto_photo"
@@ -653,7 +651,7 @@ Partial Class book_note
         '
         'editcountry
         '
-        Me.editcountry.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.country"))
+        Me.editcountry.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.country", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editcountry.Location = New System.Drawing.Point(100, 8)
         Me.editcountry.Size = New System.Drawing.Size(200, 20)
         Me.editcountry.Name = "editcountry"
@@ -676,7 +674,7 @@ Partial Class book_note
         '
         'editcity
         '
-        Me.editcity.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.city"))
+        Me.editcity.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.city", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editcity.Location = New System.Drawing.Point(404, 8)
         Me.editcity.Size = New System.Drawing.Size(130, 20)
         Me.editcity.Name = "editcity"
@@ -692,7 +690,7 @@ Partial Class book_note
         '
         'editpost_office_box
         '
-        Me.editpost_office_box.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.post-office_box"))
+        Me.editpost_office_box.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.post-office_box", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editpost_office_box.Location = New System.Drawing.Point(100, 34)
         Me.editpost_office_box.Size = New System.Drawing.Size(200, 20)
         Me.editpost_office_box.Name = "editpost_office_box"
@@ -723,7 +721,7 @@ Partial Class book_note
         '
         'editaddress1
         '
-        Me.editaddress1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.address1"))
+        Me.editaddress1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.address1", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editaddress1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.editaddress1.Multiline = True
         Me.editaddress1.Name = "editaddress1"
@@ -731,7 +729,7 @@ Partial Class book_note
         '
         'editaddress2
         '
-        Me.editaddress2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.address2"))
+        Me.editaddress2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.address2", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editaddress2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.editaddress2.Multiline = True
         Me.editaddress2.Name = "editaddress2"
@@ -747,7 +745,7 @@ Partial Class book_note
         '
         'edithomephone
         '
-        Me.edithomephone.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.homephone"))
+        Me.edithomephone.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.homephone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.edithomephone.Location = New System.Drawing.Point(100, 8)
         Me.edithomephone.Size = New System.Drawing.Size(200, 20)
         Me.edithomephone.Name = "edithomephone"
@@ -763,7 +761,7 @@ Partial Class book_note
         '
         'editworkphone
         '
-        Me.editworkphone.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.workphone"))
+        Me.editworkphone.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.workphone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editworkphone.Location = New System.Drawing.Point(404, 8)
         Me.editworkphone.Size = New System.Drawing.Size(200, 20)
         Me.editworkphone.Name = "editworkphone"
@@ -779,7 +777,7 @@ Partial Class book_note
         '
         'editmobilephone
         '
-        Me.editmobilephone.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.mobilephone"))
+        Me.editmobilephone.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.mobilephone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editmobilephone.Location = New System.Drawing.Point(100, 34)
         Me.editmobilephone.Size = New System.Drawing.Size(200, 20)
         Me.editmobilephone.Name = "editmobilephone"
@@ -795,7 +793,7 @@ Partial Class book_note
         '
         'editalternativePhone
         '
-        Me.editalternativePhone.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.alternativePhone"))
+        Me.editalternativePhone.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.alternativePhone", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editalternativePhone.Location = New System.Drawing.Point(404, 34)
         Me.editalternativePhone.Size = New System.Drawing.Size(200, 20)
         Me.editalternativePhone.Name = "editalternativePhone"
@@ -811,7 +809,7 @@ Partial Class book_note
         '
         'editfax
         '
-        Me.editfax.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.fax"))
+        Me.editfax.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.fax", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editfax.Location = New System.Drawing.Point(100, 60)
         Me.editfax.Size = New System.Drawing.Size(200, 20)
         Me.editfax.Name = "editfax"
@@ -827,7 +825,7 @@ Partial Class book_note
         '
         'editemail
         '
-        Me.editemail.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.email"))
+        Me.editemail.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.email", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editemail.Location = New System.Drawing.Point(404, 60)
         Me.editemail.Size = New System.Drawing.Size(200, 20)
         Me.editemail.Name = "editemail"
@@ -843,7 +841,7 @@ Partial Class book_note
         '
         'editweb
         '
-        Me.editweb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.web"))
+        Me.editweb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.book_dset1, "book.web", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editweb.Location = New System.Drawing.Point(100, 86)
         Me.editweb.Size = New System.Drawing.Size(200, 20)
         Me.editweb.Name = "editweb"
