@@ -228,15 +228,15 @@ Partial Class book_note
         'lblNavLocation
         '
         Me.lblNavLocation.Location = New System.Drawing.Point(8, 0)
-        Me.lblNavLocation.Size = New System.Drawing.Size(275, 20)
+        Me.lblNavLocation.Size = New System.Drawing.Size(245, 20)
         Me.lblNavLocation.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblNavLocation.Text = "record :"
         Me.lblNavLocation.Name = "lblNavLocation"
         '
         'lboperation
         '
-        Me.lboperation.Location = New System.Drawing.Point(299, 0)
-        Me.lboperation.Size = New System.Drawing.Size(275, 20)
+        Me.lboperation.Location = New System.Drawing.Point(269, 0)
+        Me.lboperation.Size = New System.Drawing.Size(245, 20)
         Me.lboperation.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lboperation.Text = "navigation operation"
         Me.lboperation.Name = "lboperation"
@@ -245,8 +245,8 @@ Partial Class book_note
         '
         Me.Panel22.Controls.Add(Me.ToolBar1)
         Me.Panel22.Controls.Add(Me.ToolBar2)
-        Me.Panel22.Location = New System.Drawing.Point(291, 22)
-        Me.Panel22.Size = New System.Drawing.Size(260, 34)
+        Me.Panel22.Location = New System.Drawing.Point(261, 22)
+        Me.Panel22.Size = New System.Drawing.Size(320, 34)
         Me.Panel22.Name = "Panel22"
         '
         'Panel3
@@ -852,11 +852,11 @@ Partial Class book_note
         Me.ToolBar1.Appearance = System.Windows.Forms.ToolBarAppearance.Flat
         Me.ToolBar1.AutoSize = False
         Me.ToolBar1.Buttons.AddRange(New System.Windows.Forms.ToolBarButton() {Me.ToolBarfirst, Me.ToolBarpreview})
-        Me.ToolBar1.ButtonSize = New System.Drawing.Size(60, 26)
+        Me.ToolBar1.ButtonSize = New System.Drawing.Size(74, 26)
         Me.ToolBar1.Divider = False
         Me.ToolBar1.Dock = System.Windows.Forms.DockStyle.None
         Me.ToolBar1.Location = New System.Drawing.Point(0, 0)
-        Me.ToolBar1.Size = New System.Drawing.Size(128, 30)
+        Me.ToolBar1.Size = New System.Drawing.Size(160, 30)
         Me.ToolBar1.TextAlign = System.Windows.Forms.ToolBarTextAlign.Right
         Me.ToolBar1.Name = "ToolBar1"
         Me.ToolBar1.TabIndex = 37
@@ -876,11 +876,11 @@ Partial Class book_note
         Me.ToolBar2.Appearance = System.Windows.Forms.ToolBarAppearance.Flat
         Me.ToolBar2.AutoSize = False
         Me.ToolBar2.Buttons.AddRange(New System.Windows.Forms.ToolBarButton() {Me.ToolBarnext, Me.ToolBarlast})
-        Me.ToolBar2.ButtonSize = New System.Drawing.Size(60, 26)
+        Me.ToolBar2.ButtonSize = New System.Drawing.Size(74, 26)
         Me.ToolBar2.Divider = False
         Me.ToolBar2.Dock = System.Windows.Forms.DockStyle.None
-        Me.ToolBar2.Location = New System.Drawing.Point(130, 0)
-        Me.ToolBar2.Size = New System.Drawing.Size(128, 30)
+        Me.ToolBar2.Location = New System.Drawing.Point(160, 0)
+        Me.ToolBar2.Size = New System.Drawing.Size(160, 30)
         Me.ToolBar2.TextAlign = System.Windows.Forms.ToolBarTextAlign.Right
         Me.ToolBar2.Name = "ToolBar2"
         Me.ToolBar2.TabIndex = 38
