@@ -57,7 +57,7 @@ Public Class BookNoteTests
                                           states.Add(b.lblNavLocation.Text & " " & b.ToolBarfirst.Enabled & b.ToolBarpreview.Enabled & b.ToolBarnext.Enabled & b.ToolBarlast.Enabled)
                                       Next
                                       Assert.Equal({"record :  1  of   " & n & " FalseFalseTrueTrue", "record :  2  of   " & n & " TrueTrueTrueTrue",
-                                                    "record :  " & n & "  of   " & n & " TrueTrueFalseFalse", "record :  " & n - 1 & "  of   " & n & " TrueTrue" & (n > 2) & (n > 2)}, states)
+                                                    "record :  " & n & "  of   " & n & " TrueTrueFalseFalse", "record :  " & n - 1 & "  of   " & n & " TrueTrueTrueTrue"}, states)
                                   End Sub))
     End Sub
 
