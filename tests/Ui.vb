@@ -11,6 +11,7 @@ Public Module Ui
     Private ReadOnly work As New BlockingCollection(Of Action)
     Private ReadOnly failures As New List(Of Exception)
     Private uiThread As Thread
+    Private hung As Boolean
     Private openedMain As mainform
 
     ''' <summary>Runs body on the UI thread and rethrows the first failure of it or its answers.</summary>
@@ -27,6 +28,7 @@ Public Module Ui
                 uiThread.Start()
             End If
         End SyncLock
+        If hung Then Throw New TimeoutException("the UI thread hangs since an earlier test")
         Using done As New ManualResetEventSlim
             work.Add(Sub()
                          Try
@@ -37,7 +39,10 @@ Public Module Ui
                              done.Set()
                          End Try
                      End Sub)
-            If Not done.Wait(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("the UI thread hangs: a dialog left unanswered?")
+            If Not done.Wait(TimeSpan.FromSeconds(120)) Then
+                hung = True
+                Throw New TimeoutException("the UI thread hangs: a dialog left unanswered?")
+            End If
         End Using
         If failures.Count > 0 Then
             Dim first = failures(0)
