@@ -236,7 +236,7 @@ Partial Public Class agenda
 
     Private Sub sub_serialno(ByVal v_entry_type As String, ByVal strdate_d As String, ByVal strdate_m As String, ByVal strdate_y As String)
         load_serialno(v_entry_type, strdate_d, strdate_m, strdate_y)
-        Dim Nechk As Boolean = False : Dim i As Integer
+        Dim i As Integer
         Dim x As Integer = 1
         Select Case vdset1.Tables("agenda").Rows.Count
             ' An empty list starts numbering at 1.
@@ -256,7 +256,6 @@ Partial Public Class agenda
                         ' new_serialno. x only reaches 26 after serials 1 to 25 have all matched
                         ' in turn.
                         x = x + 1 : If x = 26 Then err_serialno(v_entry_type) : Exit Sub
-                        Nechk = True
                     End If
                 Next i
                 new_serialno = x
