@@ -38,23 +38,13 @@ Public Class AgendaTests
             0, day, desc, type, day, Format(day, "dd"), Format(day, "MM"), Format(day, "yyyy"), time, serial, prio)
     End Sub
 
-    ''' <summary>
-    ''' Opens the agenda from the main window's menu, runs body on it, then clicks its ok. Mono's
-    ''' ShowDialog makes the active form the owner of each dialog; those links are undone afterwards,
-    ''' since a form still owned when the test run unloads is finalized after its owner's fonts and
-    ''' fails.
-    ''' </summary>
+    ''' <summary>Opens the agenda from the main window's menu, runs body on it, then clicks its ok.</summary>
     Private Shared Sub WithAgenda(ByVal body As Action(Of agenda))
         OnModal(Sub(f)
                     body(DirectCast(f, agenda))
                     Click(DirectCast(f, agenda).btn_ok)
                 End Sub)
         MainWindow().Menuagenda.PerformClick()
-        For Each owner In New Form() {MainWindow(), fagenda, fagenda_task, fagenda_appoint, faganda_time}
-            For Each owned In owner.OwnedForms
-                owned.Owner = Nothing
-            Next
-        Next
     End Sub
 
     ''' <summary>The texts of the visible rows 1 to 24 of one column, e.g. "TxtA" (tasks) or "TxtB" (appointments).</summary>
