@@ -173,8 +173,9 @@ Public Class BookNoteTests
                                       Click(b.ToolBaradd)
                                       OnMessage(DialogResult.Yes)
                                       Click(b.Btnphoto_del)
+                                      b.OpenFileDialog1.InitialDirectory = Path.GetTempPath()
                                       OnModal(Sub(f)
-                                                  f.Controls.OfType(Of ComboBox)().Single(Function(c) c.Text = "").Text = photo
+                                                  f.Controls.OfType(Of ComboBox)().Single(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = photo
                                                   Click(f.Controls.OfType(Of Button)().Single(Function(c) c.Text = "Open"))
                                               End Sub)
                                       Click(b.Btnphoto_new)
