@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Linq
 
 Public Class BookNoteTests
     ''' <summary>A father name of this run only, so the records a test adds are its own.</summary>

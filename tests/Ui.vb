@@ -26,6 +26,7 @@ Public Module Ui
                 uiThread.IsBackground = True
                 uiThread.SetApartmentState(ApartmentState.STA)
                 uiThread.Start()
+                AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not hung Then Run(AddressOf DisposeForms)
             End If
         End SyncLock
         If hung Then Throw New TimeoutException("the UI thread hangs since an earlier test")
@@ -49,6 +50,19 @@ Public Module Ui
             failures.Clear()
             ExceptionDispatchInfo.Capture(first).Throw()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Disposes the open forms and the forms they own on the UI thread when the run ends: Mono's
+    ''' finalizer of an owned form otherwise lays out its owner after the fonts are gone, and fails.
+    ''' </summary>
+    Private Sub DisposeForms()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToArray()
+            For Each owned In f.OwnedForms
+                owned.Dispose()
+            Next
+            f.Dispose()
+        Next
     End Sub
 
     ''' <summary>The program's main window, opened once as the program opens it.</summary>
