@@ -53,16 +53,22 @@ Public Module Ui
     End Sub
 
     ''' <summary>
-    ''' Disposes the open forms and the forms they own on the UI thread when the run ends: Mono's
+    ''' Disposes the shared forms the program keeps in Module1 (hidden, not closed, so not open) and
+    ''' the open forms on the UI thread when the run ends, each owned form before its owner: Mono's
     ''' finalizer of an owned form otherwise lays out its owner after the fonts are gone, and fails.
     ''' </summary>
     Private Sub DisposeForms()
-        For Each f In Application.OpenForms.Cast(Of Form)().ToArray()
-            For Each owned In f.OwnedForms
-                owned.Dispose()
-            Next
-            f.Dispose()
+        Dim kept = New Form() {faganda_time, fagenda_appoint, fagenda_task, fagenda, fbooknote}
+        For Each f In kept.Concat(Application.OpenForms.Cast(Of Form)()).ToArray()
+            DisposeWithOwned(f)
         Next
+    End Sub
+
+    Private Sub DisposeWithOwned(ByVal f As Form)
+        For Each owned In f.OwnedForms
+            DisposeWithOwned(owned)
+        Next
+        f.Dispose()
     End Sub
 
     ''' <summary>The program's main window, opened once as the program opens it.</summary>
