@@ -113,8 +113,10 @@ Partial Class book_note
     End Sub
 
 
-    Private Sub book_note_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+    Private Sub book_note_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         close_response()
+        ' No leaves the flags set, and the close is cancelled so the unsaved changes stay.
+        e.Cancel = mbaddflag Or mbeditflag
     End Sub
 
     Private Sub ToolBar1_ButtonClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolBarButtonClickEventArgs) Handles ToolBar1.ButtonClick
@@ -209,7 +211,7 @@ Partial Class book_note
             vresponse = MsgBox(vmsg, MsgBoxStyle.Information + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, Title)
             If (vresponse = MsgBoxResult.Yes) Then
                 ' The flags are cleared before Close so that close_response, which runs again from
-                ' the Closed handler, closes without asking a second time.
+                ' the Closing handler, closes without asking a second time.
                 mbaddflag = False
                 mbeditflag = False
                 Me.Close()
