@@ -240,6 +240,28 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
+    Public Sub A_task_whose_appointment_is_not_written_is_kept()
+        Row("T", 1, today, "call the bank", , "H")
+        Sql("CREATE TRIGGER refuse_appointment BEFORE INSERT ON agenda WHEN NEW.entry_type = 'A' BEGIN SELECT RAISE(ABORT, 'refused'); END")
+        Try
+            Ui.Run(Sub() WithAgenda(Sub(a)
+                                        a.ChkA1.Checked = True
+                                        OnModal(Sub(f)
+                                                    Fill(DirectCast(f, agenda_appoint), "call the bank", 10)
+                                                    OnMessage(DialogResult.OK, shown)
+                                                    Click(DirectCast(f, agenda_appoint).Btn_ok)
+                                                End Sub)
+                                        Click(a.Btn_movetask)
+                                        Assert.Equal({"call the bank"}, Rows(a, "TxtA"))
+                                        Assert.Empty(Rows(a, "TxtB"))
+                                    End Sub))
+        Finally
+            Sql("DROP TRIGGER refuse_appointment")
+        End Try
+        Assert.Single(shown, Function(text) text.Contains("refused"))
+    End Sub
+
+    <Fact>
     Public Sub Date_picker_days_list_and_scroll_bars_navigate_the_agenda()
         Dim otherMonth = New Date(today.Year, If(today.Month = 1, 2, 1), 1)
         Dim nextYear = New Date(today.Year + 1, today.Month, 1)

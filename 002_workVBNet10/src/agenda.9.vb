@@ -452,12 +452,13 @@ Partial Public Class agenda
             v_year = Trim(Microsoft.VisualBasic.Str(CDate(current_date).Year))
             sub_serialno("A", v_day, v_month, v_year)
             ' Same 24-per-day limit as for a new appointment. When the day is full, nothing is
-            ' added and the task is kept.
+            ' added and the task is kept. A failed write leaves the new row pending: the rows are
+            ' read again and the task is kept too.
             If vdset1.Tables("agenda").Rows.Count < 24 Then
                 Me.BindingContext(Agendadset1, "agenda").EndCurrentEdit()
                 Agendadset1.agenda.Rows.Add(Agendadset1.agenda.NewRow())
                 Sub_Update1("new_appointment", Agendadset1.agenda.Count - 1)
-                sub_delmovetask()
+                If Agendadset1.HasChanges() Then LoadDataSet() Else sub_delmovetask()
                 ChkA_Checked(False)
             Else
                 ' appointment full
