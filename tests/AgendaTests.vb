@@ -1,4 +1,6 @@
+Imports System.Globalization
 Imports System.Reflection
+Imports System.Threading
 
 ''' <summary>
 ''' The agenda as the main window opens it (fagenda, with fagenda_task, fagenda_appoint and
@@ -125,6 +127,28 @@ Public Class AgendaTests
                                     Assert.Equal(" appointment", a.lappoint.Text)
                                     Assert.True(a.PicB_empty.Visible)
                                 End Sub))
+    End Sub
+
+    <Fact>
+    Public Sub Opens_on_today_and_lists_a_13th_where_the_day_comes_before_the_month()
+        Dim thirteenth = New Date(today.Year, today.Month, 13)
+        Row("A", 1, today, "stand-up", "09:00 AM")
+        Row("A", 2, thirteenth, "review", "10:00 AM")
+        Ui.Run(Sub()
+                   Dim culture = Thread.CurrentThread.CurrentCulture
+                   Thread.CurrentThread.CurrentCulture = New CultureInfo("en-GB")
+                   Try
+                       WithAgenda(Sub(a)
+                                      Assert.Equal(FormatDateTime(today, DateFormat.LongDate), a.ltoday.Text)
+                                      Assert.Contains("stand-up", Rows(a, "TxtB"))
+                                      a.cmb_correspond.SelectedItem = Format(thirteenth, "M/d/yyyy")
+                                      Assert.Equal(FormatDateTime(thirteenth, DateFormat.LongDate), a.ltoday.Text)
+                                      Assert.Contains("review", Rows(a, "TxtB"))
+                                  End Sub)
+                   Finally
+                       Thread.CurrentThread.CurrentCulture = culture
+                   End Try
+               End Sub)
     End Sub
 
     <Fact>

@@ -435,12 +435,11 @@ Partial Public Class agenda
 
             sub_currentdate(v_currentmonth, v_currentyear)
 
-            ' "M/d/yyyy" gives no leading zeros and a four-digit year. The "/" is replaced by the
-            ' current culture's date separator.
-            current_date = Format(DateTime.Now, "M/d/yyyy")
+            ' "yyyy-MM-dd" puts the year first, so every culture reads it back in the same order.
+            current_date = Format(DateTime.Now, "yyyy-MM-dd")
 
-            ' Convert.ToDateTime reads the string in the current culture's date order. The result
-            ' has no time of day, so it is midnight.
+            ' Convert.ToDateTime reads the year-first string the same way in every culture. The
+            ' result has no time of day, so it is midnight.
             appoint_date = Convert.ToDateTime(current_date)
 
             ' The text date, not the DateTime, selects the appointments.

@@ -4,12 +4,13 @@ Partial Public Class agenda
     Inherits System.Windows.Forms.Form
 
     Private Sub cmb_correspond_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_correspond.SelectedIndexChanged
-        current_date = Format(cmb_correspond.SelectedItem, "")
+        ' The item is read with the M/d/yyyy pattern it was written with.
+        current_date = Format(DateTime.ParseExact(cmb_correspond.SelectedItem, "M/d/yyyy", Nothing), "yyyy-MM-dd")
         appoint_date = Convert.ToDateTime(current_date)
-        load_value(current_date) : ltoday.Text = FormatDateTime(Convert.ToDateTime(cmb_correspond.SelectedItem), DateFormat.LongDate)
+        load_value(current_date) : ltoday.Text = FormatDateTime(appoint_date, DateFormat.LongDate)
         ' Setting the picker raises its ValueChanged handler when the date differs, and that
         ' handler clears this combo. The combo text is therefore written back last.
-        DateTimePicker1.Text = current_date : cmb_correspond.Text = current_date
+        DateTimePicker1.Value = appoint_date : cmb_correspond.Text = Format(appoint_date, "M/d/yyyy")
     End Sub
 
     Private Sub Chckmonth_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chckmonth.CheckedChanged
@@ -31,9 +32,9 @@ Partial Public Class agenda
     End Sub
 
     Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
-        ' afteredit_appoint formats current_date with the same M/d/yyyy pattern; keep the two
+        ' afteredit_appoint formats current_date with the same yyyy-MM-dd pattern; keep the two
         ' alike.
-        current_date = Format(DateTimePicker1.Value, "M/d/yyyy")
+        current_date = Format(DateTimePicker1.Value, "yyyy-MM-dd")
         appoint_date = Convert.ToDateTime(current_date)
         load_value(current_date) : sub_currentdate(v_currentmonth, v_currentyear)
         ltoday.Text = FormatDateTime(DateTimePicker1.Value, DateFormat.LongDate)
@@ -487,8 +488,8 @@ Partial Public Class agenda
     Private Sub toedit_appoint(ByVal v_order As String, ByVal v_time As String, ByVal v_descrip As String, ByVal v_bookid As String)
         ' As with tasks, an empty serial box gives order 0.
         appoint_type = "edit" : appoint_order = CInt(Val(v_order))
-        ' Convert.ToDateTime parses with the current culture, so current_date must be in a form
-        ' that culture reads.
+        ' Convert.ToDateTime parses with the current culture, which reads current_date's
+        ' year-first form in every culture.
         appoint_time = v_time : appoint_date = Convert.ToDateTime(current_date)
         agenda_desc = v_descrip : appoint_bookid = v_bookid
         fagenda_appoint.ShowDialog()
@@ -506,7 +507,7 @@ Partial Public Class agenda
                     If Trim(CType(Agendadset1.Tables("agenda").Rows(i).Item("entry_type"), String)) = "A" _
                         And Agendadset1.Tables("agenda").Rows(i).Item("serialno") = appoint_order _
                         And Trim(Format(Agendadset1.Tables("agenda").Rows(i).Item("ondate"), "M/d/yyyy")) = Trim(Format(Convert.ToDateTime(current_date), "M/d/yyyy")) Then
-                        current_date = Format(appoint_date, "M/d/yyyy") : Sub_Update1("edit_appointment", i) : LoadDataSet() : load_value(current_date) : Exit For
+                        current_date = Format(appoint_date, "yyyy-MM-dd") : Sub_Update1("edit_appointment", i) : LoadDataSet() : load_value(current_date) : Exit For
                     End If
                 Next i
             End If

@@ -35,7 +35,7 @@ Partial Public Class agenda
         If appoint_flag = True Then
             ' Switch current_date to the date chosen in the dialog. The serial number, the new row
             ' and the reload then all use that date rather than the one shown before.
-            current_date = Format(appoint_date, "M/d/yyyy")
+            current_date = Format(appoint_date, "yyyy-MM-dd")
             If CDate(current_date).Day > 0 And CDate(current_date).Day < 10 Then
                 v_day = "0" & Trim(Microsoft.VisualBasic.Str(CDate(current_date).Day))
             Else
@@ -438,7 +438,7 @@ Partial Public Class agenda
     Public Sub aftermove_taskappoint()
         Dim v_month, v_day, v_year As String
         If appoint_flag = True Then
-            current_date = Format(appoint_date, "M/d/yyyy")
+            current_date = Format(appoint_date, "yyyy-MM-dd")
             If CDate(current_date).Day > 0 And CDate(current_date).Day < 10 Then
                 v_day = "0" & Trim(Microsoft.VisualBasic.Str(CDate(current_date).Day))
             Else
