@@ -1,4 +1,5 @@
 Imports System.Globalization
+Imports System.IO
 Imports System.Reflection
 Imports System.Threading
 
@@ -108,6 +109,17 @@ Public Class AgendaTests
                     Click(DirectCast(f, agenda_appoint).Btn_ok)
                 End Sub)
         Click(a.Btn_newappoint)
+    End Sub
+
+    ''' <summary>Runs body with the program's database out of reach: its folder is moved away meanwhile.</summary>
+    Private Shared Sub Unreachable(ByVal body As Action)
+        Dim data = Path.Combine(Path.GetDirectoryName(GetType(agenda).Assembly.Location), "work_VBNet_10", "data")
+        Directory.Move(data, data & ".away")
+        Try
+            body()
+        Finally
+            Directory.Move(data & ".away", data)
+        End Try
     End Sub
 
     <Fact>
@@ -283,6 +295,35 @@ Public Class AgendaTests
             Sql("DROP TRIGGER refuse_appointment")
         End Try
         Assert.Single(shown, Function(text) text.Contains("refused"))
+    End Sub
+
+    <Fact>
+    Public Sub With_the_database_out_of_reach_a_step_shows_the_error_and_stops()
+        Row("T", 1, today, "call the bank", , "H")
+        Ui.Run(Sub() WithAgenda(Sub(a)
+                                    a.ChkA1.Checked = True
+                                    Unreachable(Sub()
+                                                    OnMessages(2, shown)
+                                                    a.Chckmonth.Checked = False
+                                                    OnMessages(1, shown)
+                                                    Click(a.Btn_movetask)
+                                                End Sub)
+                                    Assert.Equal({"call the bank"}, Rows(a, "TxtA"))
+                                    OnModal(Sub(f)
+                                                Dim ap = DirectCast(f, agenda_appoint)
+                                                Fill(ap, "call Rami", 8)
+                                                Unreachable(Sub()
+                                                                OnMessages(2, shown)
+                                                                ap.cmbname.SelectedItem = "Khoury"
+                                                                Click(ap.Btn_ok)
+                                                            End Sub)
+                                                Assert.True(ap.Visible)
+                                                Click(ap.Btn_cancel)
+                                            End Sub)
+                                    Click(a.Btn_newappoint)
+                                End Sub))
+        Assert.Equal(5, shown.Count)
+        Assert.All(shown, Sub(text) Assert.Contains("work_VBNet.sql", text))
     End Sub
 
     <Fact>

@@ -120,6 +120,15 @@ Public Module Ui
                 End Sub)
     End Sub
 
+    ''' <summary>Answers the next count message boxes, one after another, with OK; their texts go to shown.</summary>
+    Public Sub OnMessages(ByVal count As Integer, ByVal shown As List(Of String))
+        OnModal(Sub(f)
+                    shown.Add(MessageText(f))
+                    If count > 1 Then OnMessages(count - 1, shown)
+                    f.DialogResult = DialogResult.OK
+                End Sub)
+    End Sub
+
     ''' <summary>The text of a message box form.</summary>
     Public Function MessageText(ByVal box As Form) As String
         Dim field = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)

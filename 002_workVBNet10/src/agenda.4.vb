@@ -75,8 +75,9 @@ Partial Public Class agenda
         vdset1.EnforceConstraints = True
         dbConnection.Close()
 
-        ' The list is cleared first, so a query with no rows leaves it empty.
+        ' The list is cleared first, so a query with no rows, or a failed one, leaves it empty.
         cmb_correspond.Items.Clear()
+        If vdset1.Tables("agenda") Is Nothing Then Exit Sub
         If vdset1.Tables("agenda").Rows.Count > 0 Then
             For i_1 As Integer = 0 To vdset1.Tables("agenda").Rows.Count - 1
                 ' A v_currentyear of 1 limits the list to this year, and a current_month of 1

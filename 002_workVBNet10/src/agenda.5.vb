@@ -43,6 +43,8 @@ Partial Public Class agenda
 
         ' appointment
         Call sub_loaddata("A", vday, vmonth, vyear)
+        ' A failed load has shown its error and left no table to read.
+        If vdset1.Tables("agenda") Is Nothing Then Exit Sub
         ' Both the counted label and the empty placeholder rely on this row count. The zero case
         ' is handled separately below.
         If (vdset1.Tables("agenda").Rows.Count > 0) Then
@@ -190,6 +192,7 @@ Partial Public Class agenda
 
         ' tasklist
         Call sub_loaddata("T", "", "", "")
+        If vdset1.Tables("agenda") Is Nothing Then Exit Sub
         ' This reads the same "agenda" table as the appointment section. Every appointment read
         ' and the appointment label therefore have to finish before the task load above replaces
         ' what the table holds.

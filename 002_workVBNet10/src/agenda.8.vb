@@ -104,8 +104,9 @@ Partial Public Class agenda
         vdset1.EnforceConstraints = False
         'Fill the dataset
         Try
-            ' A failed open or fill is only reported in a message box and not rethrown.
-            ' Constraints are switched back on and the connection closed below in either case.
+            ' A failed open or fill is reported in a message box and not rethrown; it leaves no
+            ' table, which load_value checks. Constraints are switched back on and the connection
+            ' closed below in either case.
             dbConnection.Open() : vda1.Fill(vdset1, "agenda")
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -207,6 +208,7 @@ Partial Public Class agenda
 
     Private Sub Btn_newtask_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_newtask.Click
         load_serialno("T", "", "", "")
+        If vdset1.Tables("agenda") Is Nothing Then Exit Sub
         ' The count comes from load_serialno, which includes tasks with blank descriptions. Once
         ' 24 task rows of any kind exist, the dialog is refused.
         If vdset1.Tables("agenda").Rows.Count < 24 Then
@@ -223,6 +225,7 @@ Partial Public Class agenda
             ' The free serial is chosen and the rows recounted from a fresh read after the dialog
             ' has closed.
             sub_serialno("T", "", "", "") : load_serialno("T", "", "", "")
+            If vdset1.Tables("agenda") Is Nothing Then Exit Sub
             If vdset1.Tables("agenda").Rows.Count < 25 Then
                 ' Pending edits on the bound row are committed before a new row is appended. The
                 ' new row's index is Count - 1, which is what Sub_Update1 receives.
@@ -237,6 +240,7 @@ Partial Public Class agenda
 
     Private Sub sub_serialno(ByVal v_entry_type As String, ByVal strdate_d As String, ByVal strdate_m As String, ByVal strdate_y As String)
         load_serialno(v_entry_type, strdate_d, strdate_m, strdate_y)
+        If vdset1.Tables("agenda") Is Nothing Then Exit Sub
         Dim i As Integer
         Dim x As Integer = 1
         Select Case vdset1.Tables("agenda").Rows.Count

@@ -20,6 +20,7 @@ Partial Public Class agenda
         v_year = Trim(Microsoft.VisualBasic.Str(CDate(current_date).Year))
         sub_serialno("A", v_day, v_month, v_year)
         load_serialno("A", v_day, v_month, v_year)
+        If vdset1.Tables("agenda") Is Nothing Then Exit Sub
         ' Twenty-four or more rows means the day is full. afternew_appoint and
         ' aftermove_taskappoint use the same limit with "< 24", so all three must change together.
         If vdset1.Tables("agenda").Rows.Count > 23 Then
@@ -48,6 +49,7 @@ Partial Public Class agenda
             End If
             v_year = Trim(Microsoft.VisualBasic.Str(CDate(current_date).Year))
             sub_serialno("A", v_day, v_month, v_year)
+            If vdset1.Tables("agenda") Is Nothing Then Exit Sub
             If vdset1.Tables("agenda").Rows.Count < 24 Then
                 ' Commit any pending bound-control edit before adding the row, so the later
                 ' GetChanges includes it.
@@ -398,7 +400,9 @@ Partial Public Class agenda
         appoint_type = "task_appoint"
         serial_taskappoint = Trim(list_chktask.Items(0))
         sub_movetask("T", serial_taskappoint)
-        ' Assumes sub_movetask found a row; its description pre-fills the appointment dialog.
+        ' A failed query has shown its error and left no table; otherwise sub_movetask found the
+        ' row, whose description pre-fills the appointment dialog.
+        If vdset1.Tables("agenda") Is Nothing Then Exit Sub
         agenda_desc = vdset1.Tables("agenda").Rows(0)("description")
         fagenda_appoint.ShowDialog()
 
@@ -451,6 +455,7 @@ Partial Public Class agenda
             End If
             v_year = Trim(Microsoft.VisualBasic.Str(CDate(current_date).Year))
             sub_serialno("A", v_day, v_month, v_year)
+            If vdset1.Tables("agenda") Is Nothing Then Exit Sub
             ' Same 24-per-day limit as for a new appointment. When the day is full, nothing is
             ' added and the task is kept. A failed write leaves the new row pending: the rows are
             ' read again and the task is kept too.

@@ -181,6 +181,8 @@ Public Class agenda_appoint
         End Try
         vDset.EnforceConstraints = True
         dbConnection.Close()
+        ' A failed query has shown its error and left no table to read.
+        If vDset.Tables("book") Is Nothing Then Exit Sub
 
         ' In edit mode a contact that is not found shows placeholders in place of a name. The loop
         ' below is skipped.
@@ -309,6 +311,7 @@ Public Class agenda_appoint
                 Select Case appoint_type
                     Case "task_appoint"
                         sub_Full("A", DateTimePicker1.Value)
+                        If vDset.Tables("agenda") Is Nothing Then Exit Sub
                         ' sub_Full has just replaced vDset, so this counts that date's "A" rows.
                         ' 24 or more rows means the day is full and the save is refused.
                         If vDset.Tables("agenda").Rows.Count >= 24 Then
@@ -332,6 +335,7 @@ Public Class agenda_appoint
                         End If
                     Case "new"
                         sub_Full("A", DateTimePicker1.Value)
+                        If vDset.Tables("agenda") Is Nothing Then Exit Sub
                         ' Same 24-row limit as the task move, checked on the date now in the
                         ' picker, not on appoint_date.
                         If vDset.Tables("agenda").Rows.Count >= 24 Then

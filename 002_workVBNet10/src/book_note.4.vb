@@ -95,6 +95,8 @@ Partial Class book_note
 
         vdset1.EnforceConstraints = True
         dbConnection1.Close()
+        ' A failed query has shown its error and left no table to read.
+        If vdset1.Tables("book") Is Nothing Then Exit Sub
         For myrow = 0 To vdset1.Tables("book").Rows.Count - 1
             Select Case v_field
                 Case "name"
@@ -615,6 +617,8 @@ LblNothing:
             End If
 
             Call sub_updateok(Trim(editname.Text), Trim(editfirst_name.Text), Trim(editfather_name.Text))
+            ' A failed duplicate check has shown its error: nothing is saved and the entry stays.
+            If vdset1.Tables("book") Is Nothing Then Exit Sub
 
             ' The flags are cleared before the redraw so that the form returns to navigation mode.
             If mbaddflag = True Then mbaddflag = False
@@ -668,6 +672,7 @@ LblNothing:
 
         vdset1.EnforceConstraints = True
         dbConnection1.Close()
+        If vdset1.Tables("book") Is Nothing Then Exit Sub
 
         Dim myrow As Integer
 
