@@ -55,7 +55,7 @@ Public Class agenda_appoint
 
         Try
             dbConnection.Open()
-            vDaa.Fill(vDset, "agenda")
+            vDaa.Fill(vDseta, "agenda")
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
