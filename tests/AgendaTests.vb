@@ -353,6 +353,7 @@ Public Class AgendaTests
                                     Scroll(a.VScrollBarB1, 12)
                                     Scroll(a.VScrollBarA1, 12)
                                     Assert.Equal({firstTop, firstTop}, {a.TxtB13.Top, a.TxtA13.Top})
+                                    Assert.Equal(a.PicA13.Top, a.PTxA13.Top)
                                 End Sub))
     End Sub
 

@@ -21,19 +21,14 @@ Partial Public Class agenda
                 ' The chosen row is the only one placed from v_PanA1 directly. Every later row is
                 ' chained from the panel Top set just before it.
                 PanA1.Top = v_PanA1
-                ' This copies PicA1.Top as it is before the next line moves the picture. So PTxA1
-                ' ends up where PicA1 was after the previous call, not where PicA1 is placed now.
-                ' Swapping this line with the next would make PTxA1 follow the new position
-                ' instead. On the first call the value is whatever Top PicA1 had before any call
-                ' here. If v_PanA1 and v_PicA have not changed, calling twice with the same value
-                ' leaves PTxA1 and PicA1 at the same Top.
-                PTxA1.Top = PicA1.Top
                 ' Picture, text box and button each keep a fixed offset from their row's panel:
                 ' Top = panel Top − offset. The offsets are read again on every call. Changing
                 ' v_PicA, v_TxtA or v_BtnA between calls moves those controls only in the rows the
                 ' next call reaches. Rows above the chosen one keep the offset from the call that
                 ' last placed them.
                 PicA1.Top = v_PanA1 - v_PicA
+                ' PTxA1 copies PicA1.Top once the picture has moved, so the two stay level.
+                PTxA1.Top = PicA1.Top
                 TxtA1.Top = v_PanA1 - v_TxtA
                 BtnA1.Top = v_PanA1 - v_BtnA
                 ' ChkA1 and StxA1 both use v_chk, so they always get the same Top. Giving one of
@@ -49,82 +44,81 @@ Partial Public Class agenda
                 ' edited and the matching ones in the other Cases are not, the gap between two
                 ' given rows depends on which row was chosen.
                 PanA2.Top = PanA1.Top + 24
-                ' This has the same ordering as PTxA1: PTxA2 takes PicA2's Top from before this
-                ' call, because PicA2 is moved only on the next line.
-                PTxA2.Top = PicA2.Top
+                ' As for PTxA1: PTxA2 takes PicA2's new Top, set on the line before.
                 PicA2.Top = PanA2.Top - v_PicA
+                PTxA2.Top = PicA2.Top
                 TxtA2.Top = PanA2.Top - v_TxtA
                 BtnA2.Top = PanA2.Top - v_BtnA
                 ChkA2.Top = PanA2.Top - v_chk
                 StxA2.Top = PanA2.Top - v_chk
 
                 PanA3.Top = PanA2.Top + 24
-                PTxA3.Top = PicA3.Top
                 PicA3.Top = PanA3.Top - v_PicA
+                PTxA3.Top = PicA3.Top
                 TxtA3.Top = PanA3.Top - v_TxtA
                 BtnA3.Top = PanA3.Top - v_BtnA
                 ChkA3.Top = PanA3.Top - v_chk
                 StxA3.Top = PanA3.Top - v_chk
 
                 PanA4.Top = PanA3.Top + 24
-                PTxA4.Top = PicA4.Top
                 PicA4.Top = PanA4.Top - v_PicA
+                PTxA4.Top = PicA4.Top
                 TxtA4.Top = PanA4.Top - v_TxtA
                 BtnA4.Top = PanA4.Top - v_BtnA
                 ChkA4.Top = PanA4.Top - v_chk
                 StxA4.Top = PanA4.Top - v_chk
 
                 PanA5.Top = PanA4.Top + 24
-                PTxA5.Top = PicA5.Top
                 PicA5.Top = PanA5.Top - v_PicA
+                PTxA5.Top = PicA5.Top
                 TxtA5.Top = PanA5.Top - v_TxtA
                 BtnA5.Top = PanA5.Top - v_BtnA
                 ChkA5.Top = PanA5.Top - v_chk
                 StxA5.Top = PanA5.Top - v_chk
 
                 PanA6.Top = PanA5.Top + 24
-                PTxA6.Top = PicA6.Top
                 PicA6.Top = PanA6.Top - v_PicA
+                PTxA6.Top = PicA6.Top
                 TxtA6.Top = PanA6.Top - v_TxtA
                 BtnA6.Top = PanA6.Top - v_BtnA
                 ChkA6.Top = PanA6.Top - v_chk
                 StxA6.Top = PanA6.Top - v_chk
 
                 PanA7.Top = PanA6.Top + 24
-                PTxA7.Top = PicA7.Top
                 PicA7.Top = PanA7.Top - v_PicA
+                PTxA7.Top = PicA7.Top
                 TxtA7.Top = PanA7.Top - v_TxtA
                 BtnA7.Top = PanA7.Top - v_BtnA
                 ChkA7.Top = PanA7.Top - v_chk
                 StxA7.Top = PanA7.Top - v_chk
 
                 PanA8.Top = PanA7.Top + 24
-                PTxA8.Top = PicA8.Top
                 PicA8.Top = PanA8.Top - v_PicA
+                PTxA8.Top = PicA8.Top
                 TxtA8.Top = PanA8.Top - v_TxtA
                 BtnA8.Top = PanA8.Top - v_BtnA
                 ChkA8.Top = PanA8.Top - v_chk
                 StxA8.Top = PanA8.Top - v_chk
 
                 PanA9.Top = PanA8.Top + 24
-                PTxA9.Top = PicA9.Top
                 PicA9.Top = PanA9.Top - v_PicA
+                PTxA9.Top = PicA9.Top
                 TxtA9.Top = PanA9.Top - v_TxtA
                 BtnA9.Top = PanA9.Top - v_BtnA
                 ChkA9.Top = PanA9.Top - v_chk
                 StxA9.Top = PanA9.Top - v_chk
 
                 PanA10.Top = PanA9.Top + 24
-                PTxA10.Top = PicA10.Top
                 PicA10.Top = PanA10.Top - v_PicA
+                PTxA10.Top = PicA10.Top
                 TxtA10.Top = PanA10.Top - v_TxtA
                 BtnA10.Top = PanA10.Top - v_BtnA
                 ChkA10.Top = PanA10.Top - v_chk
                 StxA10.Top = PanA10.Top - v_chk
 
                 PanA11.Top = PanA10.Top + 24
-                PTxA11.Top = PicA11.Top
                 PicA11.Top = PanA11.Top - v_PicA
+                PTxA11.Top = PicA11.Top
                 TxtA11.Top = PanA11.Top - v_TxtA
                 BtnA11.Top = PanA11.Top - v_BtnA
                 ChkA11.Top = PanA11.Top - v_chk
@@ -133,96 +127,96 @@ Partial Public Class agenda
                 ' In case 0 PanA12 lands at v_PanA1 + 264, the same Top that PanA24 gets in case
                 ' 12.
                 PanA12.Top = PanA11.Top + 24
-                PTxA12.Top = PicA12.Top
                 PicA12.Top = PanA12.Top - v_PicA
+                PTxA12.Top = PicA12.Top
                 TxtA12.Top = PanA12.Top - v_TxtA
                 BtnA12.Top = PanA12.Top - v_BtnA
                 ChkA12.Top = PanA12.Top - v_chk
                 StxA12.Top = PanA12.Top - v_chk
 
                 PanA13.Top = PanA12.Top + 24
-                PTxA13.Top = PicA13.Top
                 PicA13.Top = PanA13.Top - v_PicA
+                PTxA13.Top = PicA13.Top
                 TxtA13.Top = PanA13.Top - v_TxtA
                 BtnA13.Top = PanA13.Top - v_BtnA
                 ChkA13.Top = PanA13.Top - v_chk
                 StxA13.Top = PanA13.Top - v_chk
 
                 PanA14.Top = PanA13.Top + 24
-                PTxA14.Top = PicA14.Top
                 PicA14.Top = PanA14.Top - v_PicA
+                PTxA14.Top = PicA14.Top
                 TxtA14.Top = PanA14.Top - v_TxtA
                 BtnA14.Top = PanA14.Top - v_BtnA
                 ChkA14.Top = PanA14.Top - v_chk
                 StxA14.Top = PanA14.Top - v_chk
 
                 PanA15.Top = PanA14.Top + 24
-                PTxA15.Top = PicA15.Top
                 PicA15.Top = PanA15.Top - v_PicA
+                PTxA15.Top = PicA15.Top
                 TxtA15.Top = PanA15.Top - v_TxtA
                 BtnA15.Top = PanA15.Top - v_BtnA
                 ChkA15.Top = PanA15.Top - v_chk
                 StxA15.Top = PanA15.Top - v_chk
 
                 PanA16.Top = PanA15.Top + 24
-                PTxA16.Top = PicA16.Top
                 PicA16.Top = PanA16.Top - v_PicA
+                PTxA16.Top = PicA16.Top
                 TxtA16.Top = PanA16.Top - v_TxtA
                 BtnA16.Top = PanA16.Top - v_BtnA
                 ChkA16.Top = PanA16.Top - v_chk
                 StxA16.Top = PanA16.Top - v_chk
 
                 PanA17.Top = PanA16.Top + 24
-                PTxA17.Top = PicA17.Top
                 PicA17.Top = PanA17.Top - v_PicA
+                PTxA17.Top = PicA17.Top
                 TxtA17.Top = PanA17.Top - v_TxtA
                 BtnA17.Top = PanA17.Top - v_BtnA
                 ChkA17.Top = PanA17.Top - v_chk
                 StxA17.Top = PanA17.Top - v_chk
 
                 PanA18.Top = PanA17.Top + 24
-                PTxA18.Top = PicA18.Top
                 PicA18.Top = PanA18.Top - v_PicA
+                PTxA18.Top = PicA18.Top
                 TxtA18.Top = PanA18.Top - v_TxtA
                 BtnA18.Top = PanA18.Top - v_BtnA
                 ChkA18.Top = PanA18.Top - v_chk
                 StxA18.Top = PanA18.Top - v_chk
 
                 PanA19.Top = PanA18.Top + 24
-                PTxA19.Top = PicA19.Top
                 PicA19.Top = PanA19.Top - v_PicA
+                PTxA19.Top = PicA19.Top
                 TxtA19.Top = PanA19.Top - v_TxtA
                 BtnA19.Top = PanA19.Top - v_BtnA
                 ChkA19.Top = PanA19.Top - v_chk
                 StxA19.Top = PanA19.Top - v_chk
 
                 PanA20.Top = PanA19.Top + 24
-                PTxA20.Top = PicA20.Top
                 PicA20.Top = PanA20.Top - v_PicA
+                PTxA20.Top = PicA20.Top
                 TxtA20.Top = PanA20.Top - v_TxtA
                 BtnA20.Top = PanA20.Top - v_BtnA
                 ChkA20.Top = PanA20.Top - v_chk
                 StxA20.Top = PanA20.Top - v_chk
 
                 PanA21.Top = PanA20.Top + 24
-                PTxA21.Top = PicA21.Top
                 PicA21.Top = PanA21.Top - v_PicA
+                PTxA21.Top = PicA21.Top
                 TxtA21.Top = PanA21.Top - v_TxtA
                 BtnA21.Top = PanA21.Top - v_BtnA
                 ChkA21.Top = PanA21.Top - v_chk
                 StxA21.Top = PanA21.Top - v_chk
 
                 PanA22.Top = PanA21.Top + 24
-                PTxA22.Top = PicA22.Top
                 PicA22.Top = PanA22.Top - v_PicA
+                PTxA22.Top = PicA22.Top
                 TxtA22.Top = PanA22.Top - v_TxtA
                 BtnA22.Top = PanA22.Top - v_BtnA
                 ChkA22.Top = PanA22.Top - v_chk
                 StxA22.Top = PanA22.Top - v_chk
 
                 PanA23.Top = PanA22.Top + 24
-                PTxA23.Top = PicA23.Top
                 PicA23.Top = PanA23.Top - v_PicA
+                PTxA23.Top = PicA23.Top
                 TxtA23.Top = PanA23.Top - v_TxtA
                 BtnA23.Top = PanA23.Top - v_BtnA
                 ChkA23.Top = PanA23.Top - v_chk
@@ -233,8 +227,8 @@ Partial Public Class agenda
                 ' therefore puts all rows back into one evenly spaced column, whatever earlier
                 ' calls left above the chosen row.
                 PanA24.Top = PanA23.Top + 24
-                PTxA24.Top = PicA24.Top
                 PicA24.Top = PanA24.Top - v_PicA
+                PTxA24.Top = PicA24.Top
                 TxtA24.Top = PanA24.Top - v_TxtA
                 BtnA24.Top = PanA24.Top - v_BtnA
                 ChkA24.Top = PanA24.Top - v_chk
@@ -248,178 +242,177 @@ Partial Public Class agenda
                 ' still at v_PanA1, the same Top PanA2 gets here.
                 PanA2.Top = v_PanA1
                 ' Going straight from case 0 to case 1, PicA2 moves from v_PanA1 + 24 − v_PicA to
-                ' v_PanA1 − v_PicA. PTxA2 takes the old value and so ends 24 below PicA2. A second
-                ' call with 1 brings the two level.
-                PTxA2.Top = PicA2.Top
+                ' v_PanA1 − v_PicA, and PTxA2 follows it.
                 PicA2.Top = v_PanA1 - v_PicA
+                PTxA2.Top = PicA2.Top
                 TxtA2.Top = v_PanA1 - v_TxtA
                 BtnA2.Top = v_PanA1 - v_BtnA
                 ChkA2.Top = v_PanA1 - v_chk
                 StxA2.Top = v_PanA1 - v_chk
 
                 PanA3.Top = PanA2.Top + 24
-                PTxA3.Top = PicA3.Top
                 PicA3.Top = PanA3.Top - v_PicA
+                PTxA3.Top = PicA3.Top
                 TxtA3.Top = PanA3.Top - v_TxtA
                 BtnA3.Top = PanA3.Top - v_BtnA
                 ChkA3.Top = PanA3.Top - v_chk
                 StxA3.Top = PanA3.Top - v_chk
 
                 PanA4.Top = PanA3.Top + 24
-                PTxA4.Top = PicA4.Top
                 PicA4.Top = PanA4.Top - v_PicA
+                PTxA4.Top = PicA4.Top
                 TxtA4.Top = PanA4.Top - v_TxtA
                 BtnA4.Top = PanA4.Top - v_BtnA
                 ChkA4.Top = PanA4.Top - v_chk
                 StxA4.Top = PanA4.Top - v_chk
 
                 PanA5.Top = PanA4.Top + 24
-                PTxA5.Top = PicA5.Top
                 PicA5.Top = PanA5.Top - v_PicA
+                PTxA5.Top = PicA5.Top
                 TxtA5.Top = PanA5.Top - v_TxtA
                 BtnA5.Top = PanA5.Top - v_BtnA
                 ChkA5.Top = PanA5.Top - v_chk
                 StxA5.Top = PanA5.Top - v_chk
 
                 PanA6.Top = PanA5.Top + 24
-                PTxA6.Top = PicA6.Top
                 PicA6.Top = PanA6.Top - v_PicA
+                PTxA6.Top = PicA6.Top
                 TxtA6.Top = PanA6.Top - v_TxtA
                 BtnA6.Top = PanA6.Top - v_BtnA
                 ChkA6.Top = PanA6.Top - v_chk
                 StxA6.Top = PanA6.Top - v_chk
 
                 PanA7.Top = PanA6.Top + 24
-                PTxA7.Top = PicA7.Top
                 PicA7.Top = PanA7.Top - v_PicA
+                PTxA7.Top = PicA7.Top
                 TxtA7.Top = PanA7.Top - v_TxtA
                 BtnA7.Top = PanA7.Top - v_BtnA
                 ChkA7.Top = PanA7.Top - v_chk
                 StxA7.Top = PanA7.Top - v_chk
 
                 PanA8.Top = PanA7.Top + 24
-                PTxA8.Top = PicA8.Top
                 PicA8.Top = PanA8.Top - v_PicA
+                PTxA8.Top = PicA8.Top
                 TxtA8.Top = PanA8.Top - v_TxtA
                 BtnA8.Top = PanA8.Top - v_BtnA
                 ChkA8.Top = PanA8.Top - v_chk
                 StxA8.Top = PanA8.Top - v_chk
 
                 PanA9.Top = PanA8.Top + 24
-                PTxA9.Top = PicA9.Top
                 PicA9.Top = PanA9.Top - v_PicA
+                PTxA9.Top = PicA9.Top
                 TxtA9.Top = PanA9.Top - v_TxtA
                 BtnA9.Top = PanA9.Top - v_BtnA
                 ChkA9.Top = PanA9.Top - v_chk
                 StxA9.Top = PanA9.Top - v_chk
 
                 PanA10.Top = PanA9.Top + 24
-                PTxA10.Top = PicA10.Top
                 PicA10.Top = PanA10.Top - v_PicA
+                PTxA10.Top = PicA10.Top
                 TxtA10.Top = PanA10.Top - v_TxtA
                 BtnA10.Top = PanA10.Top - v_BtnA
                 ChkA10.Top = PanA10.Top - v_chk
                 StxA10.Top = PanA10.Top - v_chk
 
                 PanA11.Top = PanA10.Top + 24
-                PTxA11.Top = PicA11.Top
                 PicA11.Top = PanA11.Top - v_PicA
+                PTxA11.Top = PicA11.Top
                 TxtA11.Top = PanA11.Top - v_TxtA
                 BtnA11.Top = PanA11.Top - v_BtnA
                 ChkA11.Top = PanA11.Top - v_chk
                 StxA11.Top = PanA11.Top - v_chk
 
                 PanA12.Top = PanA11.Top + 24
-                PTxA12.Top = PicA12.Top
                 PicA12.Top = PanA12.Top - v_PicA
+                PTxA12.Top = PicA12.Top
                 TxtA12.Top = PanA12.Top - v_TxtA
                 BtnA12.Top = PanA12.Top - v_BtnA
                 ChkA12.Top = PanA12.Top - v_chk
                 StxA12.Top = PanA12.Top - v_chk
 
                 PanA13.Top = PanA12.Top + 24
-                PTxA13.Top = PicA13.Top
                 PicA13.Top = PanA13.Top - v_PicA
+                PTxA13.Top = PicA13.Top
                 TxtA13.Top = PanA13.Top - v_TxtA
                 BtnA13.Top = PanA13.Top - v_BtnA
                 ChkA13.Top = PanA13.Top - v_chk
                 StxA13.Top = PanA13.Top - v_chk
 
                 PanA14.Top = PanA13.Top + 24
-                PTxA14.Top = PicA14.Top
                 PicA14.Top = PanA14.Top - v_PicA
+                PTxA14.Top = PicA14.Top
                 TxtA14.Top = PanA14.Top - v_TxtA
                 BtnA14.Top = PanA14.Top - v_BtnA
                 ChkA14.Top = PanA14.Top - v_chk
                 StxA14.Top = PanA14.Top - v_chk
 
                 PanA15.Top = PanA14.Top + 24
-                PTxA15.Top = PicA15.Top
                 PicA15.Top = PanA15.Top - v_PicA
+                PTxA15.Top = PicA15.Top
                 TxtA15.Top = PanA15.Top - v_TxtA
                 BtnA15.Top = PanA15.Top - v_BtnA
                 ChkA15.Top = PanA15.Top - v_chk
                 StxA15.Top = PanA15.Top - v_chk
 
                 PanA16.Top = PanA15.Top + 24
-                PTxA16.Top = PicA16.Top
                 PicA16.Top = PanA16.Top - v_PicA
+                PTxA16.Top = PicA16.Top
                 TxtA16.Top = PanA16.Top - v_TxtA
                 BtnA16.Top = PanA16.Top - v_BtnA
                 ChkA16.Top = PanA16.Top - v_chk
                 StxA16.Top = PanA16.Top - v_chk
 
                 PanA17.Top = PanA16.Top + 24
-                PTxA17.Top = PicA17.Top
                 PicA17.Top = PanA17.Top - v_PicA
+                PTxA17.Top = PicA17.Top
                 TxtA17.Top = PanA17.Top - v_TxtA
                 BtnA17.Top = PanA17.Top - v_BtnA
                 ChkA17.Top = PanA17.Top - v_chk
                 StxA17.Top = PanA17.Top - v_chk
 
                 PanA18.Top = PanA17.Top + 24
-                PTxA18.Top = PicA18.Top
                 PicA18.Top = PanA18.Top - v_PicA
+                PTxA18.Top = PicA18.Top
                 TxtA18.Top = PanA18.Top - v_TxtA
                 BtnA18.Top = PanA18.Top - v_BtnA
                 ChkA18.Top = PanA18.Top - v_chk
                 StxA18.Top = PanA18.Top - v_chk
 
                 PanA19.Top = PanA18.Top + 24
-                PTxA19.Top = PicA19.Top
                 PicA19.Top = PanA19.Top - v_PicA
+                PTxA19.Top = PicA19.Top
                 TxtA19.Top = PanA19.Top - v_TxtA
                 BtnA19.Top = PanA19.Top - v_BtnA
                 ChkA19.Top = PanA19.Top - v_chk
                 StxA19.Top = PanA19.Top - v_chk
 
                 PanA20.Top = PanA19.Top + 24
-                PTxA20.Top = PicA20.Top
                 PicA20.Top = PanA20.Top - v_PicA
+                PTxA20.Top = PicA20.Top
                 TxtA20.Top = PanA20.Top - v_TxtA
                 BtnA20.Top = PanA20.Top - v_BtnA
                 ChkA20.Top = PanA20.Top - v_chk
                 StxA20.Top = PanA20.Top - v_chk
 
                 PanA21.Top = PanA20.Top + 24
-                PTxA21.Top = PicA21.Top
                 PicA21.Top = PanA21.Top - v_PicA
+                PTxA21.Top = PicA21.Top
                 TxtA21.Top = PanA21.Top - v_TxtA
                 BtnA21.Top = PanA21.Top - v_BtnA
                 ChkA21.Top = PanA21.Top - v_chk
                 StxA21.Top = PanA21.Top - v_chk
 
                 PanA22.Top = PanA21.Top + 24
-                PTxA22.Top = PicA22.Top
                 PicA22.Top = PanA22.Top - v_PicA
+                PTxA22.Top = PicA22.Top
                 TxtA22.Top = PanA22.Top - v_TxtA
                 BtnA22.Top = PanA22.Top - v_BtnA
                 ChkA22.Top = PanA22.Top - v_chk
                 StxA22.Top = PanA22.Top - v_chk
 
                 PanA23.Top = PanA22.Top + 24
-                PTxA23.Top = PicA23.Top
                 PicA23.Top = PanA23.Top - v_PicA
+                PTxA23.Top = PicA23.Top
                 TxtA23.Top = PanA23.Top - v_TxtA
                 BtnA23.Top = PanA23.Top - v_BtnA
                 ChkA23.Top = PanA23.Top - v_chk
@@ -427,8 +420,8 @@ Partial Public Class agenda
 
                 ' In case 1, PanA24 lands at v_PanA1 + 528, 22 steps of 24.
                 PanA24.Top = PanA23.Top + 24
-                PTxA24.Top = PicA24.Top
                 PicA24.Top = PanA24.Top - v_PicA
+                PTxA24.Top = PicA24.Top
                 TxtA24.Top = PanA24.Top - v_TxtA
                 BtnA24.Top = PanA24.Top - v_BtnA
                 ChkA24.Top = PanA24.Top - v_chk
@@ -439,171 +432,169 @@ Partial Public Class agenda
                 ' Row 3 is chosen here. Rows 1 and 2 are left as they are and 22 rows are placed,
                 ' PanA3 through PanA24.
                 PanA3.Top = v_PanA1
-                ' Jumping straight from 0 to 2 moves PicA3 up by 48. PTxA3 holds the old Top, so
-                ' it ends 48 below PicA3. When the offsets are unchanged and nothing else moves
-                ' these controls, the gap is 24 times the number of places the row moved.
-                PTxA3.Top = PicA3.Top
+                ' Jumping straight from 0 to 2 moves PicA3 up by 48, and PTxA3 with it.
                 PicA3.Top = v_PanA1 - v_PicA
+                PTxA3.Top = PicA3.Top
                 TxtA3.Top = v_PanA1 - v_TxtA
                 BtnA3.Top = v_PanA1 - v_BtnA
                 ChkA3.Top = v_PanA1 - v_chk
                 StxA3.Top = v_PanA1 - v_chk
 
                 PanA4.Top = PanA3.Top + 24
-                PTxA4.Top = PicA4.Top
                 PicA4.Top = PanA4.Top - v_PicA
+                PTxA4.Top = PicA4.Top
                 TxtA4.Top = PanA4.Top - v_TxtA
                 BtnA4.Top = PanA4.Top - v_BtnA
                 ChkA4.Top = PanA4.Top - v_chk
                 StxA4.Top = PanA4.Top - v_chk
 
                 PanA5.Top = PanA4.Top + 24
-                PTxA5.Top = PicA5.Top
                 PicA5.Top = PanA5.Top - v_PicA
+                PTxA5.Top = PicA5.Top
                 TxtA5.Top = PanA5.Top - v_TxtA
                 BtnA5.Top = PanA5.Top - v_BtnA
                 ChkA5.Top = PanA5.Top - v_chk
                 StxA5.Top = PanA5.Top - v_chk
 
                 PanA6.Top = PanA5.Top + 24
-                PTxA6.Top = PicA6.Top
                 PicA6.Top = PanA6.Top - v_PicA
+                PTxA6.Top = PicA6.Top
                 TxtA6.Top = PanA6.Top - v_TxtA
                 BtnA6.Top = PanA6.Top - v_BtnA
                 ChkA6.Top = PanA6.Top - v_chk
                 StxA6.Top = PanA6.Top - v_chk
 
                 PanA7.Top = PanA6.Top + 24
-                PTxA7.Top = PicA7.Top
                 PicA7.Top = PanA7.Top - v_PicA
+                PTxA7.Top = PicA7.Top
                 TxtA7.Top = PanA7.Top - v_TxtA
                 BtnA7.Top = PanA7.Top - v_BtnA
                 ChkA7.Top = PanA7.Top - v_chk
                 StxA7.Top = PanA7.Top - v_chk
 
                 PanA8.Top = PanA7.Top + 24
-                PTxA8.Top = PicA8.Top
                 PicA8.Top = PanA8.Top - v_PicA
+                PTxA8.Top = PicA8.Top
                 TxtA8.Top = PanA8.Top - v_TxtA
                 BtnA8.Top = PanA8.Top - v_BtnA
                 ChkA8.Top = PanA8.Top - v_chk
                 StxA8.Top = PanA8.Top - v_chk
 
                 PanA9.Top = PanA8.Top + 24
-                PTxA9.Top = PicA9.Top
                 PicA9.Top = PanA9.Top - v_PicA
+                PTxA9.Top = PicA9.Top
                 TxtA9.Top = PanA9.Top - v_TxtA
                 BtnA9.Top = PanA9.Top - v_BtnA
                 ChkA9.Top = PanA9.Top - v_chk
                 StxA9.Top = PanA9.Top - v_chk
 
                 PanA10.Top = PanA9.Top + 24
-                PTxA10.Top = PicA10.Top
                 PicA10.Top = PanA10.Top - v_PicA
+                PTxA10.Top = PicA10.Top
                 TxtA10.Top = PanA10.Top - v_TxtA
                 BtnA10.Top = PanA10.Top - v_BtnA
                 ChkA10.Top = PanA10.Top - v_chk
                 StxA10.Top = PanA10.Top - v_chk
 
                 PanA11.Top = PanA10.Top + 24
-                PTxA11.Top = PicA11.Top
                 PicA11.Top = PanA11.Top - v_PicA
+                PTxA11.Top = PicA11.Top
                 TxtA11.Top = PanA11.Top - v_TxtA
                 BtnA11.Top = PanA11.Top - v_BtnA
                 ChkA11.Top = PanA11.Top - v_chk
                 StxA11.Top = PanA11.Top - v_chk
 
                 PanA12.Top = PanA11.Top + 24
-                PTxA12.Top = PicA12.Top
                 PicA12.Top = PanA12.Top - v_PicA
+                PTxA12.Top = PicA12.Top
                 TxtA12.Top = PanA12.Top - v_TxtA
                 BtnA12.Top = PanA12.Top - v_BtnA
                 ChkA12.Top = PanA12.Top - v_chk
                 StxA12.Top = PanA12.Top - v_chk
 
                 PanA13.Top = PanA12.Top + 24
-                PTxA13.Top = PicA13.Top
                 PicA13.Top = PanA13.Top - v_PicA
+                PTxA13.Top = PicA13.Top
                 TxtA13.Top = PanA13.Top - v_TxtA
                 BtnA13.Top = PanA13.Top - v_BtnA
                 ChkA13.Top = PanA13.Top - v_chk
                 StxA13.Top = PanA13.Top - v_chk
 
                 PanA14.Top = PanA13.Top + 24
-                PTxA14.Top = PicA14.Top
                 PicA14.Top = PanA14.Top - v_PicA
+                PTxA14.Top = PicA14.Top
                 TxtA14.Top = PanA14.Top - v_TxtA
                 BtnA14.Top = PanA14.Top - v_BtnA
                 ChkA14.Top = PanA14.Top - v_chk
                 StxA14.Top = PanA14.Top - v_chk
 
                 PanA15.Top = PanA14.Top + 24
-                PTxA15.Top = PicA15.Top
                 PicA15.Top = PanA15.Top - v_PicA
+                PTxA15.Top = PicA15.Top
                 TxtA15.Top = PanA15.Top - v_TxtA
                 BtnA15.Top = PanA15.Top - v_BtnA
                 ChkA15.Top = PanA15.Top - v_chk
                 StxA15.Top = PanA15.Top - v_chk
 
                 PanA16.Top = PanA15.Top + 24
-                PTxA16.Top = PicA16.Top
                 PicA16.Top = PanA16.Top - v_PicA
+                PTxA16.Top = PicA16.Top
                 TxtA16.Top = PanA16.Top - v_TxtA
                 BtnA16.Top = PanA16.Top - v_BtnA
                 ChkA16.Top = PanA16.Top - v_chk
                 StxA16.Top = PanA16.Top - v_chk
 
                 PanA17.Top = PanA16.Top + 24
-                PTxA17.Top = PicA17.Top
                 PicA17.Top = PanA17.Top - v_PicA
+                PTxA17.Top = PicA17.Top
                 TxtA17.Top = PanA17.Top - v_TxtA
                 BtnA17.Top = PanA17.Top - v_BtnA
                 ChkA17.Top = PanA17.Top - v_chk
                 StxA17.Top = PanA17.Top - v_chk
 
                 PanA18.Top = PanA17.Top + 24
-                PTxA18.Top = PicA18.Top
                 PicA18.Top = PanA18.Top - v_PicA
+                PTxA18.Top = PicA18.Top
                 TxtA18.Top = PanA18.Top - v_TxtA
                 BtnA18.Top = PanA18.Top - v_BtnA
                 ChkA18.Top = PanA18.Top - v_chk
                 StxA18.Top = PanA18.Top - v_chk
 
                 PanA19.Top = PanA18.Top + 24
-                PTxA19.Top = PicA19.Top
                 PicA19.Top = PanA19.Top - v_PicA
+                PTxA19.Top = PicA19.Top
                 TxtA19.Top = PanA19.Top - v_TxtA
                 BtnA19.Top = PanA19.Top - v_BtnA
                 ChkA19.Top = PanA19.Top - v_chk
                 StxA19.Top = PanA19.Top - v_chk
 
                 PanA20.Top = PanA19.Top + 24
-                PTxA20.Top = PicA20.Top
                 PicA20.Top = PanA20.Top - v_PicA
+                PTxA20.Top = PicA20.Top
                 TxtA20.Top = PanA20.Top - v_TxtA
                 BtnA20.Top = PanA20.Top - v_BtnA
                 ChkA20.Top = PanA20.Top - v_chk
                 StxA20.Top = PanA20.Top - v_chk
 
                 PanA21.Top = PanA20.Top + 24
-                PTxA21.Top = PicA21.Top
                 PicA21.Top = PanA21.Top - v_PicA
+                PTxA21.Top = PicA21.Top
                 TxtA21.Top = PanA21.Top - v_TxtA
                 BtnA21.Top = PanA21.Top - v_BtnA
                 ChkA21.Top = PanA21.Top - v_chk
                 StxA21.Top = PanA21.Top - v_chk
 
                 PanA22.Top = PanA21.Top + 24
-                PTxA22.Top = PicA22.Top
                 PicA22.Top = PanA22.Top - v_PicA
+                PTxA22.Top = PicA22.Top
                 TxtA22.Top = PanA22.Top - v_TxtA
                 BtnA22.Top = PanA22.Top - v_BtnA
                 ChkA22.Top = PanA22.Top - v_chk
                 StxA22.Top = PanA22.Top - v_chk
 
                 PanA23.Top = PanA22.Top + 24
-                PTxA23.Top = PicA23.Top
                 PicA23.Top = PanA23.Top - v_PicA
+                PTxA23.Top = PicA23.Top
                 TxtA23.Top = PanA23.Top - v_TxtA
                 BtnA23.Top = PanA23.Top - v_BtnA
                 ChkA23.Top = PanA23.Top - v_chk
@@ -611,8 +602,8 @@ Partial Public Class agenda
 
                 ' In case 2, PanA24 lands at v_PanA1 + 504, 21 steps of 24.
                 PanA24.Top = PanA23.Top + 24
-                PTxA24.Top = PicA24.Top
                 PicA24.Top = PanA24.Top - v_PicA
+                PTxA24.Top = PicA24.Top
                 TxtA24.Top = PanA24.Top - v_TxtA
                 BtnA24.Top = PanA24.Top - v_BtnA
                 ChkA24.Top = PanA24.Top - v_chk
@@ -625,160 +616,160 @@ Partial Public Class agenda
                 ' Going back from 3 to 2 therefore puts PanA3 to PanA24 into one column again,
                 ' with PanA4 at v_PanA1 + 24.
                 PanA4.Top = v_PanA1
-                PTxA4.Top = PicA4.Top
                 PicA4.Top = v_PanA1 - v_PicA
+                PTxA4.Top = PicA4.Top
                 TxtA4.Top = v_PanA1 - v_TxtA
                 BtnA4.Top = v_PanA1 - v_BtnA
                 ChkA4.Top = v_PanA1 - v_chk
                 StxA4.Top = v_PanA1 - v_chk
 
                 PanA5.Top = PanA4.Top + 24
-                PTxA5.Top = PicA5.Top
                 PicA5.Top = PanA5.Top - v_PicA
+                PTxA5.Top = PicA5.Top
                 TxtA5.Top = PanA5.Top - v_TxtA
                 BtnA5.Top = PanA5.Top - v_BtnA
                 ChkA5.Top = PanA5.Top - v_chk
                 StxA5.Top = PanA5.Top - v_chk
 
                 PanA6.Top = PanA5.Top + 24
-                PTxA6.Top = PicA6.Top
                 PicA6.Top = PanA6.Top - v_PicA
+                PTxA6.Top = PicA6.Top
                 TxtA6.Top = PanA6.Top - v_TxtA
                 BtnA6.Top = PanA6.Top - v_BtnA
                 ChkA6.Top = PanA6.Top - v_chk
                 StxA6.Top = PanA6.Top - v_chk
 
                 PanA7.Top = PanA6.Top + 24
-                PTxA7.Top = PicA7.Top
                 PicA7.Top = PanA7.Top - v_PicA
+                PTxA7.Top = PicA7.Top
                 TxtA7.Top = PanA7.Top - v_TxtA
                 BtnA7.Top = PanA7.Top - v_BtnA
                 ChkA7.Top = PanA7.Top - v_chk
                 StxA7.Top = PanA7.Top - v_chk
 
                 PanA8.Top = PanA7.Top + 24
-                PTxA8.Top = PicA8.Top
                 PicA8.Top = PanA8.Top - v_PicA
+                PTxA8.Top = PicA8.Top
                 TxtA8.Top = PanA8.Top - v_TxtA
                 BtnA8.Top = PanA8.Top - v_BtnA
                 ChkA8.Top = PanA8.Top - v_chk
                 StxA8.Top = PanA8.Top - v_chk
 
                 PanA9.Top = PanA8.Top + 24
-                PTxA9.Top = PicA9.Top
                 PicA9.Top = PanA9.Top - v_PicA
+                PTxA9.Top = PicA9.Top
                 TxtA9.Top = PanA9.Top - v_TxtA
                 BtnA9.Top = PanA9.Top - v_BtnA
                 ChkA9.Top = PanA9.Top - v_chk
                 StxA9.Top = PanA9.Top - v_chk
 
                 PanA10.Top = PanA9.Top + 24
-                PTxA10.Top = PicA10.Top
                 PicA10.Top = PanA10.Top - v_PicA
+                PTxA10.Top = PicA10.Top
                 TxtA10.Top = PanA10.Top - v_TxtA
                 BtnA10.Top = PanA10.Top - v_BtnA
                 ChkA10.Top = PanA10.Top - v_chk
                 StxA10.Top = PanA10.Top - v_chk
 
                 PanA11.Top = PanA10.Top + 24
-                PTxA11.Top = PicA11.Top
                 PicA11.Top = PanA11.Top - v_PicA
+                PTxA11.Top = PicA11.Top
                 TxtA11.Top = PanA11.Top - v_TxtA
                 BtnA11.Top = PanA11.Top - v_BtnA
                 ChkA11.Top = PanA11.Top - v_chk
                 StxA11.Top = PanA11.Top - v_chk
 
                 PanA12.Top = PanA11.Top + 24
-                PTxA12.Top = PicA12.Top
                 PicA12.Top = PanA12.Top - v_PicA
+                PTxA12.Top = PicA12.Top
                 TxtA12.Top = PanA12.Top - v_TxtA
                 BtnA12.Top = PanA12.Top - v_BtnA
                 ChkA12.Top = PanA12.Top - v_chk
                 StxA12.Top = PanA12.Top - v_chk
 
                 PanA13.Top = PanA12.Top + 24
-                PTxA13.Top = PicA13.Top
                 PicA13.Top = PanA13.Top - v_PicA
+                PTxA13.Top = PicA13.Top
                 TxtA13.Top = PanA13.Top - v_TxtA
                 BtnA13.Top = PanA13.Top - v_BtnA
                 ChkA13.Top = PanA13.Top - v_chk
                 StxA13.Top = PanA13.Top - v_chk
 
                 PanA14.Top = PanA13.Top + 24
-                PTxA14.Top = PicA14.Top
                 PicA14.Top = PanA14.Top - v_PicA
+                PTxA14.Top = PicA14.Top
                 TxtA14.Top = PanA14.Top - v_TxtA
                 BtnA14.Top = PanA14.Top - v_BtnA
                 ChkA14.Top = PanA14.Top - v_chk
                 StxA14.Top = PanA14.Top - v_chk
 
                 PanA15.Top = PanA14.Top + 24
-                PTxA15.Top = PicA15.Top
                 PicA15.Top = PanA15.Top - v_PicA
+                PTxA15.Top = PicA15.Top
                 TxtA15.Top = PanA15.Top - v_TxtA
                 BtnA15.Top = PanA15.Top - v_BtnA
                 ChkA15.Top = PanA15.Top - v_chk
                 StxA15.Top = PanA15.Top - v_chk
 
                 PanA16.Top = PanA15.Top + 24
-                PTxA16.Top = PicA16.Top
                 PicA16.Top = PanA16.Top - v_PicA
+                PTxA16.Top = PicA16.Top
                 TxtA16.Top = PanA16.Top - v_TxtA
                 BtnA16.Top = PanA16.Top - v_BtnA
                 ChkA16.Top = PanA16.Top - v_chk
                 StxA16.Top = PanA16.Top - v_chk
 
                 PanA17.Top = PanA16.Top + 24
-                PTxA17.Top = PicA17.Top
                 PicA17.Top = PanA17.Top - v_PicA
+                PTxA17.Top = PicA17.Top
                 TxtA17.Top = PanA17.Top - v_TxtA
                 BtnA17.Top = PanA17.Top - v_BtnA
                 ChkA17.Top = PanA17.Top - v_chk
                 StxA17.Top = PanA17.Top - v_chk
 
                 PanA18.Top = PanA17.Top + 24
-                PTxA18.Top = PicA18.Top
                 PicA18.Top = PanA18.Top - v_PicA
+                PTxA18.Top = PicA18.Top
                 TxtA18.Top = PanA18.Top - v_TxtA
                 BtnA18.Top = PanA18.Top - v_BtnA
                 ChkA18.Top = PanA18.Top - v_chk
                 StxA18.Top = PanA18.Top - v_chk
 
                 PanA19.Top = PanA18.Top + 24
-                PTxA19.Top = PicA19.Top
                 PicA19.Top = PanA19.Top - v_PicA
+                PTxA19.Top = PicA19.Top
                 TxtA19.Top = PanA19.Top - v_TxtA
                 BtnA19.Top = PanA19.Top - v_BtnA
                 ChkA19.Top = PanA19.Top - v_chk
                 StxA19.Top = PanA19.Top - v_chk
 
                 PanA20.Top = PanA19.Top + 24
-                PTxA20.Top = PicA20.Top
                 PicA20.Top = PanA20.Top - v_PicA
+                PTxA20.Top = PicA20.Top
                 TxtA20.Top = PanA20.Top - v_TxtA
                 BtnA20.Top = PanA20.Top - v_BtnA
                 ChkA20.Top = PanA20.Top - v_chk
                 StxA20.Top = PanA20.Top - v_chk
 
                 PanA21.Top = PanA20.Top + 24
-                PTxA21.Top = PicA21.Top
                 PicA21.Top = PanA21.Top - v_PicA
+                PTxA21.Top = PicA21.Top
                 TxtA21.Top = PanA21.Top - v_TxtA
                 BtnA21.Top = PanA21.Top - v_BtnA
                 ChkA21.Top = PanA21.Top - v_chk
                 StxA21.Top = PanA21.Top - v_chk
 
                 PanA22.Top = PanA21.Top + 24
-                PTxA22.Top = PicA22.Top
                 PicA22.Top = PanA22.Top - v_PicA
+                PTxA22.Top = PicA22.Top
                 TxtA22.Top = PanA22.Top - v_TxtA
                 BtnA22.Top = PanA22.Top - v_BtnA
                 ChkA22.Top = PanA22.Top - v_chk
                 StxA22.Top = PanA22.Top - v_chk
 
                 PanA23.Top = PanA22.Top + 24
-                PTxA23.Top = PicA23.Top
                 PicA23.Top = PanA23.Top - v_PicA
+                PTxA23.Top = PicA23.Top
                 TxtA23.Top = PanA23.Top - v_TxtA
                 BtnA23.Top = PanA23.Top - v_BtnA
                 ChkA23.Top = PanA23.Top - v_chk
@@ -786,8 +777,8 @@ Partial Public Class agenda
 
                 ' In case 3, PanA24 lands at v_PanA1 + 480, 20 steps of 24.
                 PanA24.Top = PanA23.Top + 24
-                PTxA24.Top = PicA24.Top
                 PicA24.Top = PanA24.Top - v_PicA
+                PTxA24.Top = PicA24.Top
                 TxtA24.Top = PanA24.Top - v_TxtA
                 BtnA24.Top = PanA24.Top - v_BtnA
                 ChkA24.Top = PanA24.Top - v_chk
@@ -800,152 +791,152 @@ Partial Public Class agenda
                 ' v_PanA1 + 48 and v_PanA1 + 72, where case 0 put them. PanA5 moves from v_PanA1 +
                 ' 96 up to v_PanA1.
                 PanA5.Top = v_PanA1
-                PTxA5.Top = PicA5.Top
                 PicA5.Top = v_PanA1 - v_PicA
+                PTxA5.Top = PicA5.Top
                 TxtA5.Top = v_PanA1 - v_TxtA
                 BtnA5.Top = v_PanA1 - v_BtnA
                 ChkA5.Top = v_PanA1 - v_chk
                 StxA5.Top = v_PanA1 - v_chk
 
                 PanA6.Top = PanA5.Top + 24
-                PTxA6.Top = PicA6.Top
                 PicA6.Top = PanA6.Top - v_PicA
+                PTxA6.Top = PicA6.Top
                 TxtA6.Top = PanA6.Top - v_TxtA
                 BtnA6.Top = PanA6.Top - v_BtnA
                 ChkA6.Top = PanA6.Top - v_chk
                 StxA6.Top = PanA6.Top - v_chk
 
                 PanA7.Top = PanA6.Top + 24
-                PTxA7.Top = PicA7.Top
                 PicA7.Top = PanA7.Top - v_PicA
+                PTxA7.Top = PicA7.Top
                 TxtA7.Top = PanA7.Top - v_TxtA
                 BtnA7.Top = PanA7.Top - v_BtnA
                 ChkA7.Top = PanA7.Top - v_chk
                 StxA7.Top = PanA7.Top - v_chk
 
                 PanA8.Top = PanA7.Top + 24
-                PTxA8.Top = PicA8.Top
                 PicA8.Top = PanA8.Top - v_PicA
+                PTxA8.Top = PicA8.Top
                 TxtA8.Top = PanA8.Top - v_TxtA
                 BtnA8.Top = PanA8.Top - v_BtnA
                 ChkA8.Top = PanA8.Top - v_chk
                 StxA8.Top = PanA8.Top - v_chk
 
                 PanA9.Top = PanA8.Top + 24
-                PTxA9.Top = PicA9.Top
                 PicA9.Top = PanA9.Top - v_PicA
+                PTxA9.Top = PicA9.Top
                 TxtA9.Top = PanA9.Top - v_TxtA
                 BtnA9.Top = PanA9.Top - v_BtnA
                 ChkA9.Top = PanA9.Top - v_chk
                 StxA9.Top = PanA9.Top - v_chk
 
                 PanA10.Top = PanA9.Top + 24
-                PTxA10.Top = PicA10.Top
                 PicA10.Top = PanA10.Top - v_PicA
+                PTxA10.Top = PicA10.Top
                 TxtA10.Top = PanA10.Top - v_TxtA
                 BtnA10.Top = PanA10.Top - v_BtnA
                 ChkA10.Top = PanA10.Top - v_chk
                 StxA10.Top = PanA10.Top - v_chk
 
                 PanA11.Top = PanA10.Top + 24
-                PTxA11.Top = PicA11.Top
                 PicA11.Top = PanA11.Top - v_PicA
+                PTxA11.Top = PicA11.Top
                 TxtA11.Top = PanA11.Top - v_TxtA
                 BtnA11.Top = PanA11.Top - v_BtnA
                 ChkA11.Top = PanA11.Top - v_chk
                 StxA11.Top = PanA11.Top - v_chk
 
                 PanA12.Top = PanA11.Top + 24
-                PTxA12.Top = PicA12.Top
                 PicA12.Top = PanA12.Top - v_PicA
+                PTxA12.Top = PicA12.Top
                 TxtA12.Top = PanA12.Top - v_TxtA
                 BtnA12.Top = PanA12.Top - v_BtnA
                 ChkA12.Top = PanA12.Top - v_chk
                 StxA12.Top = PanA12.Top - v_chk
 
                 PanA13.Top = PanA12.Top + 24
-                PTxA13.Top = PicA13.Top
                 PicA13.Top = PanA13.Top - v_PicA
+                PTxA13.Top = PicA13.Top
                 TxtA13.Top = PanA13.Top - v_TxtA
                 BtnA13.Top = PanA13.Top - v_BtnA
                 ChkA13.Top = PanA13.Top - v_chk
                 StxA13.Top = PanA13.Top - v_chk
 
                 PanA14.Top = PanA13.Top + 24
-                PTxA14.Top = PicA14.Top
                 PicA14.Top = PanA14.Top - v_PicA
+                PTxA14.Top = PicA14.Top
                 TxtA14.Top = PanA14.Top - v_TxtA
                 BtnA14.Top = PanA14.Top - v_BtnA
                 ChkA14.Top = PanA14.Top - v_chk
                 StxA14.Top = PanA14.Top - v_chk
 
                 PanA15.Top = PanA14.Top + 24
-                PTxA15.Top = PicA15.Top
                 PicA15.Top = PanA15.Top - v_PicA
+                PTxA15.Top = PicA15.Top
                 TxtA15.Top = PanA15.Top - v_TxtA
                 BtnA15.Top = PanA15.Top - v_BtnA
                 ChkA15.Top = PanA15.Top - v_chk
                 StxA15.Top = PanA15.Top - v_chk
 
                 PanA16.Top = PanA15.Top + 24
-                PTxA16.Top = PicA16.Top
                 PicA16.Top = PanA16.Top - v_PicA
+                PTxA16.Top = PicA16.Top
                 TxtA16.Top = PanA16.Top - v_TxtA
                 BtnA16.Top = PanA16.Top - v_BtnA
                 ChkA16.Top = PanA16.Top - v_chk
                 StxA16.Top = PanA16.Top - v_chk
 
                 PanA17.Top = PanA16.Top + 24
-                PTxA17.Top = PicA17.Top
                 PicA17.Top = PanA17.Top - v_PicA
+                PTxA17.Top = PicA17.Top
                 TxtA17.Top = PanA17.Top - v_TxtA
                 BtnA17.Top = PanA17.Top - v_BtnA
                 ChkA17.Top = PanA17.Top - v_chk
                 StxA17.Top = PanA17.Top - v_chk
 
                 PanA18.Top = PanA17.Top + 24
-                PTxA18.Top = PicA18.Top
                 PicA18.Top = PanA18.Top - v_PicA
+                PTxA18.Top = PicA18.Top
                 TxtA18.Top = PanA18.Top - v_TxtA
                 BtnA18.Top = PanA18.Top - v_BtnA
                 ChkA18.Top = PanA18.Top - v_chk
                 StxA18.Top = PanA18.Top - v_chk
 
                 PanA19.Top = PanA18.Top + 24
-                PTxA19.Top = PicA19.Top
                 PicA19.Top = PanA19.Top - v_PicA
+                PTxA19.Top = PicA19.Top
                 TxtA19.Top = PanA19.Top - v_TxtA
                 BtnA19.Top = PanA19.Top - v_BtnA
                 ChkA19.Top = PanA19.Top - v_chk
                 StxA19.Top = PanA19.Top - v_chk
 
                 PanA20.Top = PanA19.Top + 24
-                PTxA20.Top = PicA20.Top
                 PicA20.Top = PanA20.Top - v_PicA
+                PTxA20.Top = PicA20.Top
                 TxtA20.Top = PanA20.Top - v_TxtA
                 BtnA20.Top = PanA20.Top - v_BtnA
                 ChkA20.Top = PanA20.Top - v_chk
                 StxA20.Top = PanA20.Top - v_chk
 
                 PanA21.Top = PanA20.Top + 24
-                PTxA21.Top = PicA21.Top
                 PicA21.Top = PanA21.Top - v_PicA
+                PTxA21.Top = PicA21.Top
                 TxtA21.Top = PanA21.Top - v_TxtA
                 BtnA21.Top = PanA21.Top - v_BtnA
                 ChkA21.Top = PanA21.Top - v_chk
                 StxA21.Top = PanA21.Top - v_chk
 
                 PanA22.Top = PanA21.Top + 24
-                PTxA22.Top = PicA22.Top
                 PicA22.Top = PanA22.Top - v_PicA
+                PTxA22.Top = PicA22.Top
                 TxtA22.Top = PanA22.Top - v_TxtA
                 BtnA22.Top = PanA22.Top - v_BtnA
                 ChkA22.Top = PanA22.Top - v_chk
                 StxA22.Top = PanA22.Top - v_chk
 
                 PanA23.Top = PanA22.Top + 24
-                PTxA23.Top = PicA23.Top
                 PicA23.Top = PanA23.Top - v_PicA
+                PTxA23.Top = PicA23.Top
                 TxtA23.Top = PanA23.Top - v_TxtA
                 BtnA23.Top = PanA23.Top - v_BtnA
                 ChkA23.Top = PanA23.Top - v_chk
@@ -953,8 +944,8 @@ Partial Public Class agenda
 
                 ' In case 4, PanA24 lands at v_PanA1 + 456, 19 steps of 24.
                 PanA24.Top = PanA23.Top + 24
-                PTxA24.Top = PicA24.Top
                 PicA24.Top = PanA24.Top - v_PicA
+                PTxA24.Top = PicA24.Top
                 TxtA24.Top = PanA24.Top - v_TxtA
                 BtnA24.Top = PanA24.Top - v_BtnA
                 ChkA24.Top = PanA24.Top - v_chk
@@ -967,144 +958,144 @@ Partial Public Class agenda
                 ' v_PanA1 − v_PicA, TxtA6 at v_PanA1 − v_TxtA, and so on. The first visible row
                 ' therefore always has one fixed layout, whichever row it is.
                 PanA6.Top = v_PanA1
-                PTxA6.Top = PicA6.Top
                 PicA6.Top = v_PanA1 - v_PicA
+                PTxA6.Top = PicA6.Top
                 TxtA6.Top = v_PanA1 - v_TxtA
                 BtnA6.Top = v_PanA1 - v_BtnA
                 ChkA6.Top = v_PanA1 - v_chk
                 StxA6.Top = v_PanA1 - v_chk
 
                 PanA7.Top = PanA6.Top + 24
-                PTxA7.Top = PicA7.Top
                 PicA7.Top = PanA7.Top - v_PicA
+                PTxA7.Top = PicA7.Top
                 TxtA7.Top = PanA7.Top - v_TxtA
                 BtnA7.Top = PanA7.Top - v_BtnA
                 ChkA7.Top = PanA7.Top - v_chk
                 StxA7.Top = PanA7.Top - v_chk
 
                 PanA8.Top = PanA7.Top + 24
-                PTxA8.Top = PicA8.Top
                 PicA8.Top = PanA8.Top - v_PicA
+                PTxA8.Top = PicA8.Top
                 TxtA8.Top = PanA8.Top - v_TxtA
                 BtnA8.Top = PanA8.Top - v_BtnA
                 ChkA8.Top = PanA8.Top - v_chk
                 StxA8.Top = PanA8.Top - v_chk
 
                 PanA9.Top = PanA8.Top + 24
-                PTxA9.Top = PicA9.Top
                 PicA9.Top = PanA9.Top - v_PicA
+                PTxA9.Top = PicA9.Top
                 TxtA9.Top = PanA9.Top - v_TxtA
                 BtnA9.Top = PanA9.Top - v_BtnA
                 ChkA9.Top = PanA9.Top - v_chk
                 StxA9.Top = PanA9.Top - v_chk
 
                 PanA10.Top = PanA9.Top + 24
-                PTxA10.Top = PicA10.Top
                 PicA10.Top = PanA10.Top - v_PicA
+                PTxA10.Top = PicA10.Top
                 TxtA10.Top = PanA10.Top - v_TxtA
                 BtnA10.Top = PanA10.Top - v_BtnA
                 ChkA10.Top = PanA10.Top - v_chk
                 StxA10.Top = PanA10.Top - v_chk
 
                 PanA11.Top = PanA10.Top + 24
-                PTxA11.Top = PicA11.Top
                 PicA11.Top = PanA11.Top - v_PicA
+                PTxA11.Top = PicA11.Top
                 TxtA11.Top = PanA11.Top - v_TxtA
                 BtnA11.Top = PanA11.Top - v_BtnA
                 ChkA11.Top = PanA11.Top - v_chk
                 StxA11.Top = PanA11.Top - v_chk
 
                 PanA12.Top = PanA11.Top + 24
-                PTxA12.Top = PicA12.Top
                 PicA12.Top = PanA12.Top - v_PicA
+                PTxA12.Top = PicA12.Top
                 TxtA12.Top = PanA12.Top - v_TxtA
                 BtnA12.Top = PanA12.Top - v_BtnA
                 ChkA12.Top = PanA12.Top - v_chk
                 StxA12.Top = PanA12.Top - v_chk
 
                 PanA13.Top = PanA12.Top + 24
-                PTxA13.Top = PicA13.Top
                 PicA13.Top = PanA13.Top - v_PicA
+                PTxA13.Top = PicA13.Top
                 TxtA13.Top = PanA13.Top - v_TxtA
                 BtnA13.Top = PanA13.Top - v_BtnA
                 ChkA13.Top = PanA13.Top - v_chk
                 StxA13.Top = PanA13.Top - v_chk
 
                 PanA14.Top = PanA13.Top + 24
-                PTxA14.Top = PicA14.Top
                 PicA14.Top = PanA14.Top - v_PicA
+                PTxA14.Top = PicA14.Top
                 TxtA14.Top = PanA14.Top - v_TxtA
                 BtnA14.Top = PanA14.Top - v_BtnA
                 ChkA14.Top = PanA14.Top - v_chk
                 StxA14.Top = PanA14.Top - v_chk
 
                 PanA15.Top = PanA14.Top + 24
-                PTxA15.Top = PicA15.Top
                 PicA15.Top = PanA15.Top - v_PicA
+                PTxA15.Top = PicA15.Top
                 TxtA15.Top = PanA15.Top - v_TxtA
                 BtnA15.Top = PanA15.Top - v_BtnA
                 ChkA15.Top = PanA15.Top - v_chk
                 StxA15.Top = PanA15.Top - v_chk
 
                 PanA16.Top = PanA15.Top + 24
-                PTxA16.Top = PicA16.Top
                 PicA16.Top = PanA16.Top - v_PicA
+                PTxA16.Top = PicA16.Top
                 TxtA16.Top = PanA16.Top - v_TxtA
                 BtnA16.Top = PanA16.Top - v_BtnA
                 ChkA16.Top = PanA16.Top - v_chk
                 StxA16.Top = PanA16.Top - v_chk
 
                 PanA17.Top = PanA16.Top + 24
-                PTxA17.Top = PicA17.Top
                 PicA17.Top = PanA17.Top - v_PicA
+                PTxA17.Top = PicA17.Top
                 TxtA17.Top = PanA17.Top - v_TxtA
                 BtnA17.Top = PanA17.Top - v_BtnA
                 ChkA17.Top = PanA17.Top - v_chk
                 StxA17.Top = PanA17.Top - v_chk
 
                 PanA18.Top = PanA17.Top + 24
-                PTxA18.Top = PicA18.Top
                 PicA18.Top = PanA18.Top - v_PicA
+                PTxA18.Top = PicA18.Top
                 TxtA18.Top = PanA18.Top - v_TxtA
                 BtnA18.Top = PanA18.Top - v_BtnA
                 ChkA18.Top = PanA18.Top - v_chk
                 StxA18.Top = PanA18.Top - v_chk
 
                 PanA19.Top = PanA18.Top + 24
-                PTxA19.Top = PicA19.Top
                 PicA19.Top = PanA19.Top - v_PicA
+                PTxA19.Top = PicA19.Top
                 TxtA19.Top = PanA19.Top - v_TxtA
                 BtnA19.Top = PanA19.Top - v_BtnA
                 ChkA19.Top = PanA19.Top - v_chk
                 StxA19.Top = PanA19.Top - v_chk
 
                 PanA20.Top = PanA19.Top + 24
-                PTxA20.Top = PicA20.Top
                 PicA20.Top = PanA20.Top - v_PicA
+                PTxA20.Top = PicA20.Top
                 TxtA20.Top = PanA20.Top - v_TxtA
                 BtnA20.Top = PanA20.Top - v_BtnA
                 ChkA20.Top = PanA20.Top - v_chk
                 StxA20.Top = PanA20.Top - v_chk
 
                 PanA21.Top = PanA20.Top + 24
-                PTxA21.Top = PicA21.Top
                 PicA21.Top = PanA21.Top - v_PicA
+                PTxA21.Top = PicA21.Top
                 TxtA21.Top = PanA21.Top - v_TxtA
                 BtnA21.Top = PanA21.Top - v_BtnA
                 ChkA21.Top = PanA21.Top - v_chk
                 StxA21.Top = PanA21.Top - v_chk
 
                 PanA22.Top = PanA21.Top + 24
-                PTxA22.Top = PicA22.Top
                 PicA22.Top = PanA22.Top - v_PicA
+                PTxA22.Top = PicA22.Top
                 TxtA22.Top = PanA22.Top - v_TxtA
                 BtnA22.Top = PanA22.Top - v_BtnA
                 ChkA22.Top = PanA22.Top - v_chk
                 StxA22.Top = PanA22.Top - v_chk
 
                 PanA23.Top = PanA22.Top + 24
-                PTxA23.Top = PicA23.Top
                 PicA23.Top = PanA23.Top - v_PicA
+                PTxA23.Top = PicA23.Top
                 TxtA23.Top = PanA23.Top - v_TxtA
                 BtnA23.Top = PanA23.Top - v_BtnA
                 ChkA23.Top = PanA23.Top - v_chk
@@ -1112,8 +1103,8 @@ Partial Public Class agenda
 
                 ' In case 5, PanA24 lands at v_PanA1 + 432, 18 steps of 24.
                 PanA24.Top = PanA23.Top + 24
-                PTxA24.Top = PicA24.Top
                 PicA24.Top = PanA24.Top - v_PicA
+                PTxA24.Top = PicA24.Top
                 TxtA24.Top = PanA24.Top - v_TxtA
                 BtnA24.Top = PanA24.Top - v_BtnA
                 ChkA24.Top = PanA24.Top - v_chk
@@ -1123,136 +1114,136 @@ Partial Public Class agenda
             Case 6
                 ' Row 7 is chosen here, rows 1 to 6 are left as they are, and 18 rows are placed.
                 PanA7.Top = v_PanA1
-                PTxA7.Top = PicA7.Top
                 PicA7.Top = v_PanA1 - v_PicA
+                PTxA7.Top = PicA7.Top
                 TxtA7.Top = v_PanA1 - v_TxtA
                 BtnA7.Top = v_PanA1 - v_BtnA
                 ChkA7.Top = v_PanA1 - v_chk
                 StxA7.Top = v_PanA1 - v_chk
 
                 PanA8.Top = PanA7.Top + 24
-                PTxA8.Top = PicA8.Top
                 PicA8.Top = PanA8.Top - v_PicA
+                PTxA8.Top = PicA8.Top
                 TxtA8.Top = PanA8.Top - v_TxtA
                 BtnA8.Top = PanA8.Top - v_BtnA
                 ChkA8.Top = PanA8.Top - v_chk
                 StxA8.Top = PanA8.Top - v_chk
 
                 PanA9.Top = PanA8.Top + 24
-                PTxA9.Top = PicA9.Top
                 PicA9.Top = PanA9.Top - v_PicA
+                PTxA9.Top = PicA9.Top
                 TxtA9.Top = PanA9.Top - v_TxtA
                 BtnA9.Top = PanA9.Top - v_BtnA
                 ChkA9.Top = PanA9.Top - v_chk
                 StxA9.Top = PanA9.Top - v_chk
 
                 PanA10.Top = PanA9.Top + 24
-                PTxA10.Top = PicA10.Top
                 PicA10.Top = PanA10.Top - v_PicA
+                PTxA10.Top = PicA10.Top
                 TxtA10.Top = PanA10.Top - v_TxtA
                 BtnA10.Top = PanA10.Top - v_BtnA
                 ChkA10.Top = PanA10.Top - v_chk
                 StxA10.Top = PanA10.Top - v_chk
 
                 PanA11.Top = PanA10.Top + 24
-                PTxA11.Top = PicA11.Top
                 PicA11.Top = PanA11.Top - v_PicA
+                PTxA11.Top = PicA11.Top
                 TxtA11.Top = PanA11.Top - v_TxtA
                 BtnA11.Top = PanA11.Top - v_BtnA
                 ChkA11.Top = PanA11.Top - v_chk
                 StxA11.Top = PanA11.Top - v_chk
 
                 PanA12.Top = PanA11.Top + 24
-                PTxA12.Top = PicA12.Top
                 PicA12.Top = PanA12.Top - v_PicA
+                PTxA12.Top = PicA12.Top
                 TxtA12.Top = PanA12.Top - v_TxtA
                 BtnA12.Top = PanA12.Top - v_BtnA
                 ChkA12.Top = PanA12.Top - v_chk
                 StxA12.Top = PanA12.Top - v_chk
 
                 PanA13.Top = PanA12.Top + 24
-                PTxA13.Top = PicA13.Top
                 PicA13.Top = PanA13.Top - v_PicA
+                PTxA13.Top = PicA13.Top
                 TxtA13.Top = PanA13.Top - v_TxtA
                 BtnA13.Top = PanA13.Top - v_BtnA
                 ChkA13.Top = PanA13.Top - v_chk
                 StxA13.Top = PanA13.Top - v_chk
 
                 PanA14.Top = PanA13.Top + 24
-                PTxA14.Top = PicA14.Top
                 PicA14.Top = PanA14.Top - v_PicA
+                PTxA14.Top = PicA14.Top
                 TxtA14.Top = PanA14.Top - v_TxtA
                 BtnA14.Top = PanA14.Top - v_BtnA
                 ChkA14.Top = PanA14.Top - v_chk
                 StxA14.Top = PanA14.Top - v_chk
 
                 PanA15.Top = PanA14.Top + 24
-                PTxA15.Top = PicA15.Top
                 PicA15.Top = PanA15.Top - v_PicA
+                PTxA15.Top = PicA15.Top
                 TxtA15.Top = PanA15.Top - v_TxtA
                 BtnA15.Top = PanA15.Top - v_BtnA
                 ChkA15.Top = PanA15.Top - v_chk
                 StxA15.Top = PanA15.Top - v_chk
 
                 PanA16.Top = PanA15.Top + 24
-                PTxA16.Top = PicA16.Top
                 PicA16.Top = PanA16.Top - v_PicA
+                PTxA16.Top = PicA16.Top
                 TxtA16.Top = PanA16.Top - v_TxtA
                 BtnA16.Top = PanA16.Top - v_BtnA
                 ChkA16.Top = PanA16.Top - v_chk
                 StxA16.Top = PanA16.Top - v_chk
 
                 PanA17.Top = PanA16.Top + 24
-                PTxA17.Top = PicA17.Top
                 PicA17.Top = PanA17.Top - v_PicA
+                PTxA17.Top = PicA17.Top
                 TxtA17.Top = PanA17.Top - v_TxtA
                 BtnA17.Top = PanA17.Top - v_BtnA
                 ChkA17.Top = PanA17.Top - v_chk
                 StxA17.Top = PanA17.Top - v_chk
 
                 PanA18.Top = PanA17.Top + 24
-                PTxA18.Top = PicA18.Top
                 PicA18.Top = PanA18.Top - v_PicA
+                PTxA18.Top = PicA18.Top
                 TxtA18.Top = PanA18.Top - v_TxtA
                 BtnA18.Top = PanA18.Top - v_BtnA
                 ChkA18.Top = PanA18.Top - v_chk
                 StxA18.Top = PanA18.Top - v_chk
 
                 PanA19.Top = PanA18.Top + 24
-                PTxA19.Top = PicA19.Top
                 PicA19.Top = PanA19.Top - v_PicA
+                PTxA19.Top = PicA19.Top
                 TxtA19.Top = PanA19.Top - v_TxtA
                 BtnA19.Top = PanA19.Top - v_BtnA
                 ChkA19.Top = PanA19.Top - v_chk
                 StxA19.Top = PanA19.Top - v_chk
 
                 PanA20.Top = PanA19.Top + 24
-                PTxA20.Top = PicA20.Top
                 PicA20.Top = PanA20.Top - v_PicA
+                PTxA20.Top = PicA20.Top
                 TxtA20.Top = PanA20.Top - v_TxtA
                 BtnA20.Top = PanA20.Top - v_BtnA
                 ChkA20.Top = PanA20.Top - v_chk
                 StxA20.Top = PanA20.Top - v_chk
 
                 PanA21.Top = PanA20.Top + 24
-                PTxA21.Top = PicA21.Top
                 PicA21.Top = PanA21.Top - v_PicA
+                PTxA21.Top = PicA21.Top
                 TxtA21.Top = PanA21.Top - v_TxtA
                 BtnA21.Top = PanA21.Top - v_BtnA
                 ChkA21.Top = PanA21.Top - v_chk
                 StxA21.Top = PanA21.Top - v_chk
 
                 PanA22.Top = PanA21.Top + 24
-                PTxA22.Top = PicA22.Top
                 PicA22.Top = PanA22.Top - v_PicA
+                PTxA22.Top = PicA22.Top
                 TxtA22.Top = PanA22.Top - v_TxtA
                 BtnA22.Top = PanA22.Top - v_BtnA
                 ChkA22.Top = PanA22.Top - v_chk
                 StxA22.Top = PanA22.Top - v_chk
 
                 PanA23.Top = PanA22.Top + 24
-                PTxA23.Top = PicA23.Top
                 PicA23.Top = PanA23.Top - v_PicA
+                PTxA23.Top = PicA23.Top
                 TxtA23.Top = PanA23.Top - v_TxtA
                 BtnA23.Top = PanA23.Top - v_BtnA
                 ChkA23.Top = PanA23.Top - v_chk
@@ -1260,8 +1251,8 @@ Partial Public Class agenda
 
                 ' In case 6, PanA24 lands at v_PanA1 + 408, 17 steps of 24.
                 PanA24.Top = PanA23.Top + 24
-                PTxA24.Top = PicA24.Top
                 PicA24.Top = PanA24.Top - v_PicA
+                PTxA24.Top = PicA24.Top
                 TxtA24.Top = PanA24.Top - v_TxtA
                 BtnA24.Top = PanA24.Top - v_BtnA
                 ChkA24.Top = PanA24.Top - v_chk
@@ -1271,128 +1262,128 @@ Partial Public Class agenda
             Case 7
                 ' Row 8 is chosen here, rows 1 to 7 are left as they are, and 17 rows are placed.
                 PanA8.Top = v_PanA1
-                PTxA8.Top = PicA8.Top
                 PicA8.Top = v_PanA1 - v_PicA
+                PTxA8.Top = PicA8.Top
                 TxtA8.Top = v_PanA1 - v_TxtA
                 BtnA8.Top = v_PanA1 - v_BtnA
                 ChkA8.Top = v_PanA1 - v_chk
                 StxA8.Top = v_PanA1 - v_chk
 
                 PanA9.Top = PanA8.Top + 24
-                PTxA9.Top = PicA9.Top
                 PicA9.Top = PanA9.Top - v_PicA
+                PTxA9.Top = PicA9.Top
                 TxtA9.Top = PanA9.Top - v_TxtA
                 BtnA9.Top = PanA9.Top - v_BtnA
                 ChkA9.Top = PanA9.Top - v_chk
                 StxA9.Top = PanA9.Top - v_chk
 
                 PanA10.Top = PanA9.Top + 24
-                PTxA10.Top = PicA10.Top
                 PicA10.Top = PanA10.Top - v_PicA
+                PTxA10.Top = PicA10.Top
                 TxtA10.Top = PanA10.Top - v_TxtA
                 BtnA10.Top = PanA10.Top - v_BtnA
                 ChkA10.Top = PanA10.Top - v_chk
                 StxA10.Top = PanA10.Top - v_chk
 
                 PanA11.Top = PanA10.Top + 24
-                PTxA11.Top = PicA11.Top
                 PicA11.Top = PanA11.Top - v_PicA
+                PTxA11.Top = PicA11.Top
                 TxtA11.Top = PanA11.Top - v_TxtA
                 BtnA11.Top = PanA11.Top - v_BtnA
                 ChkA11.Top = PanA11.Top - v_chk
                 StxA11.Top = PanA11.Top - v_chk
 
                 PanA12.Top = PanA11.Top + 24
-                PTxA12.Top = PicA12.Top
                 PicA12.Top = PanA12.Top - v_PicA
+                PTxA12.Top = PicA12.Top
                 TxtA12.Top = PanA12.Top - v_TxtA
                 BtnA12.Top = PanA12.Top - v_BtnA
                 ChkA12.Top = PanA12.Top - v_chk
                 StxA12.Top = PanA12.Top - v_chk
 
                 PanA13.Top = PanA12.Top + 24
-                PTxA13.Top = PicA13.Top
                 PicA13.Top = PanA13.Top - v_PicA
+                PTxA13.Top = PicA13.Top
                 TxtA13.Top = PanA13.Top - v_TxtA
                 BtnA13.Top = PanA13.Top - v_BtnA
                 ChkA13.Top = PanA13.Top - v_chk
                 StxA13.Top = PanA13.Top - v_chk
 
                 PanA14.Top = PanA13.Top + 24
-                PTxA14.Top = PicA14.Top
                 PicA14.Top = PanA14.Top - v_PicA
+                PTxA14.Top = PicA14.Top
                 TxtA14.Top = PanA14.Top - v_TxtA
                 BtnA14.Top = PanA14.Top - v_BtnA
                 ChkA14.Top = PanA14.Top - v_chk
                 StxA14.Top = PanA14.Top - v_chk
 
                 PanA15.Top = PanA14.Top + 24
-                PTxA15.Top = PicA15.Top
                 PicA15.Top = PanA15.Top - v_PicA
+                PTxA15.Top = PicA15.Top
                 TxtA15.Top = PanA15.Top - v_TxtA
                 BtnA15.Top = PanA15.Top - v_BtnA
                 ChkA15.Top = PanA15.Top - v_chk
                 StxA15.Top = PanA15.Top - v_chk
 
                 PanA16.Top = PanA15.Top + 24
-                PTxA16.Top = PicA16.Top
                 PicA16.Top = PanA16.Top - v_PicA
+                PTxA16.Top = PicA16.Top
                 TxtA16.Top = PanA16.Top - v_TxtA
                 BtnA16.Top = PanA16.Top - v_BtnA
                 ChkA16.Top = PanA16.Top - v_chk
                 StxA16.Top = PanA16.Top - v_chk
 
                 PanA17.Top = PanA16.Top + 24
-                PTxA17.Top = PicA17.Top
                 PicA17.Top = PanA17.Top - v_PicA
+                PTxA17.Top = PicA17.Top
                 TxtA17.Top = PanA17.Top - v_TxtA
                 BtnA17.Top = PanA17.Top - v_BtnA
                 ChkA17.Top = PanA17.Top - v_chk
                 StxA17.Top = PanA17.Top - v_chk
 
                 PanA18.Top = PanA17.Top + 24
-                PTxA18.Top = PicA18.Top
                 PicA18.Top = PanA18.Top - v_PicA
+                PTxA18.Top = PicA18.Top
                 TxtA18.Top = PanA18.Top - v_TxtA
                 BtnA18.Top = PanA18.Top - v_BtnA
                 ChkA18.Top = PanA18.Top - v_chk
                 StxA18.Top = PanA18.Top - v_chk
 
                 PanA19.Top = PanA18.Top + 24
-                PTxA19.Top = PicA19.Top
                 PicA19.Top = PanA19.Top - v_PicA
+                PTxA19.Top = PicA19.Top
                 TxtA19.Top = PanA19.Top - v_TxtA
                 BtnA19.Top = PanA19.Top - v_BtnA
                 ChkA19.Top = PanA19.Top - v_chk
                 StxA19.Top = PanA19.Top - v_chk
 
                 PanA20.Top = PanA19.Top + 24
-                PTxA20.Top = PicA20.Top
                 PicA20.Top = PanA20.Top - v_PicA
+                PTxA20.Top = PicA20.Top
                 TxtA20.Top = PanA20.Top - v_TxtA
                 BtnA20.Top = PanA20.Top - v_BtnA
                 ChkA20.Top = PanA20.Top - v_chk
                 StxA20.Top = PanA20.Top - v_chk
 
                 PanA21.Top = PanA20.Top + 24
-                PTxA21.Top = PicA21.Top
                 PicA21.Top = PanA21.Top - v_PicA
+                PTxA21.Top = PicA21.Top
                 TxtA21.Top = PanA21.Top - v_TxtA
                 BtnA21.Top = PanA21.Top - v_BtnA
                 ChkA21.Top = PanA21.Top - v_chk
                 StxA21.Top = PanA21.Top - v_chk
 
                 PanA22.Top = PanA21.Top + 24
-                PTxA22.Top = PicA22.Top
                 PicA22.Top = PanA22.Top - v_PicA
+                PTxA22.Top = PicA22.Top
                 TxtA22.Top = PanA22.Top - v_TxtA
                 BtnA22.Top = PanA22.Top - v_BtnA
                 ChkA22.Top = PanA22.Top - v_chk
                 StxA22.Top = PanA22.Top - v_chk
 
                 PanA23.Top = PanA22.Top + 24
-                PTxA23.Top = PicA23.Top
                 PicA23.Top = PanA23.Top - v_PicA
+                PTxA23.Top = PicA23.Top
                 TxtA23.Top = PanA23.Top - v_TxtA
                 BtnA23.Top = PanA23.Top - v_BtnA
                 ChkA23.Top = PanA23.Top - v_chk
@@ -1400,8 +1391,8 @@ Partial Public Class agenda
 
                 ' In case 7, PanA24 lands at v_PanA1 + 384, 16 steps of 24.
                 PanA24.Top = PanA23.Top + 24
-                PTxA24.Top = PicA24.Top
                 PicA24.Top = PanA24.Top - v_PicA
+                PTxA24.Top = PicA24.Top
                 TxtA24.Top = PanA24.Top - v_TxtA
                 BtnA24.Top = PanA24.Top - v_BtnA
                 ChkA24.Top = PanA24.Top - v_chk
@@ -1411,120 +1402,120 @@ Partial Public Class agenda
             Case 8
                 ' Row 9 is chosen here, rows 1 to 8 are left as they are, and 16 rows are placed.
                 PanA9.Top = v_PanA1
-                PTxA9.Top = PicA9.Top
                 PicA9.Top = v_PanA1 - v_PicA
+                PTxA9.Top = PicA9.Top
                 TxtA9.Top = v_PanA1 - v_TxtA
                 BtnA9.Top = v_PanA1 - v_BtnA
                 ChkA9.Top = v_PanA1 - v_chk
                 StxA9.Top = v_PanA1 - v_chk
 
                 PanA10.Top = PanA9.Top + 24
-                PTxA10.Top = PicA10.Top
                 PicA10.Top = PanA10.Top - v_PicA
+                PTxA10.Top = PicA10.Top
                 TxtA10.Top = PanA10.Top - v_TxtA
                 BtnA10.Top = PanA10.Top - v_BtnA
                 ChkA10.Top = PanA10.Top - v_chk
                 StxA10.Top = PanA10.Top - v_chk
 
                 PanA11.Top = PanA10.Top + 24
-                PTxA11.Top = PicA11.Top
                 PicA11.Top = PanA11.Top - v_PicA
+                PTxA11.Top = PicA11.Top
                 TxtA11.Top = PanA11.Top - v_TxtA
                 BtnA11.Top = PanA11.Top - v_BtnA
                 ChkA11.Top = PanA11.Top - v_chk
                 StxA11.Top = PanA11.Top - v_chk
 
                 PanA12.Top = PanA11.Top + 24
-                PTxA12.Top = PicA12.Top
                 PicA12.Top = PanA12.Top - v_PicA
+                PTxA12.Top = PicA12.Top
                 TxtA12.Top = PanA12.Top - v_TxtA
                 BtnA12.Top = PanA12.Top - v_BtnA
                 ChkA12.Top = PanA12.Top - v_chk
                 StxA12.Top = PanA12.Top - v_chk
 
                 PanA13.Top = PanA12.Top + 24
-                PTxA13.Top = PicA13.Top
                 PicA13.Top = PanA13.Top - v_PicA
+                PTxA13.Top = PicA13.Top
                 TxtA13.Top = PanA13.Top - v_TxtA
                 BtnA13.Top = PanA13.Top - v_BtnA
                 ChkA13.Top = PanA13.Top - v_chk
                 StxA13.Top = PanA13.Top - v_chk
 
                 PanA14.Top = PanA13.Top + 24
-                PTxA14.Top = PicA14.Top
                 PicA14.Top = PanA14.Top - v_PicA
+                PTxA14.Top = PicA14.Top
                 TxtA14.Top = PanA14.Top - v_TxtA
                 BtnA14.Top = PanA14.Top - v_BtnA
                 ChkA14.Top = PanA14.Top - v_chk
                 StxA14.Top = PanA14.Top - v_chk
 
                 PanA15.Top = PanA14.Top + 24
-                PTxA15.Top = PicA15.Top
                 PicA15.Top = PanA15.Top - v_PicA
+                PTxA15.Top = PicA15.Top
                 TxtA15.Top = PanA15.Top - v_TxtA
                 BtnA15.Top = PanA15.Top - v_BtnA
                 ChkA15.Top = PanA15.Top - v_chk
                 StxA15.Top = PanA15.Top - v_chk
 
                 PanA16.Top = PanA15.Top + 24
-                PTxA16.Top = PicA16.Top
                 PicA16.Top = PanA16.Top - v_PicA
+                PTxA16.Top = PicA16.Top
                 TxtA16.Top = PanA16.Top - v_TxtA
                 BtnA16.Top = PanA16.Top - v_BtnA
                 ChkA16.Top = PanA16.Top - v_chk
                 StxA16.Top = PanA16.Top - v_chk
 
                 PanA17.Top = PanA16.Top + 24
-                PTxA17.Top = PicA17.Top
                 PicA17.Top = PanA17.Top - v_PicA
+                PTxA17.Top = PicA17.Top
                 TxtA17.Top = PanA17.Top - v_TxtA
                 BtnA17.Top = PanA17.Top - v_BtnA
                 ChkA17.Top = PanA17.Top - v_chk
                 StxA17.Top = PanA17.Top - v_chk
 
                 PanA18.Top = PanA17.Top + 24
-                PTxA18.Top = PicA18.Top
                 PicA18.Top = PanA18.Top - v_PicA
+                PTxA18.Top = PicA18.Top
                 TxtA18.Top = PanA18.Top - v_TxtA
                 BtnA18.Top = PanA18.Top - v_BtnA
                 ChkA18.Top = PanA18.Top - v_chk
                 StxA18.Top = PanA18.Top - v_chk
 
                 PanA19.Top = PanA18.Top + 24
-                PTxA19.Top = PicA19.Top
                 PicA19.Top = PanA19.Top - v_PicA
+                PTxA19.Top = PicA19.Top
                 TxtA19.Top = PanA19.Top - v_TxtA
                 BtnA19.Top = PanA19.Top - v_BtnA
                 ChkA19.Top = PanA19.Top - v_chk
                 StxA19.Top = PanA19.Top - v_chk
 
                 PanA20.Top = PanA19.Top + 24
-                PTxA20.Top = PicA20.Top
                 PicA20.Top = PanA20.Top - v_PicA
+                PTxA20.Top = PicA20.Top
                 TxtA20.Top = PanA20.Top - v_TxtA
                 BtnA20.Top = PanA20.Top - v_BtnA
                 ChkA20.Top = PanA20.Top - v_chk
                 StxA20.Top = PanA20.Top - v_chk
 
                 PanA21.Top = PanA20.Top + 24
-                PTxA21.Top = PicA21.Top
                 PicA21.Top = PanA21.Top - v_PicA
+                PTxA21.Top = PicA21.Top
                 TxtA21.Top = PanA21.Top - v_TxtA
                 BtnA21.Top = PanA21.Top - v_BtnA
                 ChkA21.Top = PanA21.Top - v_chk
                 StxA21.Top = PanA21.Top - v_chk
 
                 PanA22.Top = PanA21.Top + 24
-                PTxA22.Top = PicA22.Top
                 PicA22.Top = PanA22.Top - v_PicA
+                PTxA22.Top = PicA22.Top
                 TxtA22.Top = PanA22.Top - v_TxtA
                 BtnA22.Top = PanA22.Top - v_BtnA
                 ChkA22.Top = PanA22.Top - v_chk
                 StxA22.Top = PanA22.Top - v_chk
 
                 PanA23.Top = PanA22.Top + 24
-                PTxA23.Top = PicA23.Top
                 PicA23.Top = PanA23.Top - v_PicA
+                PTxA23.Top = PicA23.Top
                 TxtA23.Top = PanA23.Top - v_TxtA
                 BtnA23.Top = PanA23.Top - v_BtnA
                 ChkA23.Top = PanA23.Top - v_chk
@@ -1532,8 +1523,8 @@ Partial Public Class agenda
 
                 ' In case 8, PanA24 lands at v_PanA1 + 360, 15 steps of 24.
                 PanA24.Top = PanA23.Top + 24
-                PTxA24.Top = PicA24.Top
                 PicA24.Top = PanA24.Top - v_PicA
+                PTxA24.Top = PicA24.Top
                 TxtA24.Top = PanA24.Top - v_TxtA
                 BtnA24.Top = PanA24.Top - v_BtnA
                 ChkA24.Top = PanA24.Top - v_chk
@@ -1543,112 +1534,112 @@ Partial Public Class agenda
             Case 9
                 ' Row 10 is chosen here, rows 1 to 9 are left as they are, and 15 rows are placed.
                 PanA10.Top = v_PanA1
-                PTxA10.Top = PicA10.Top
                 PicA10.Top = v_PanA1 - v_PicA
+                PTxA10.Top = PicA10.Top
                 TxtA10.Top = v_PanA1 - v_TxtA
                 BtnA10.Top = v_PanA1 - v_BtnA
                 ChkA10.Top = v_PanA1 - v_chk
                 StxA10.Top = v_PanA1 - v_chk
 
                 PanA11.Top = PanA10.Top + 24
-                PTxA11.Top = PicA11.Top
                 PicA11.Top = PanA11.Top - v_PicA
+                PTxA11.Top = PicA11.Top
                 TxtA11.Top = PanA11.Top - v_TxtA
                 BtnA11.Top = PanA11.Top - v_BtnA
                 ChkA11.Top = PanA11.Top - v_chk
                 StxA11.Top = PanA11.Top - v_chk
 
                 PanA12.Top = PanA11.Top + 24
-                PTxA12.Top = PicA12.Top
                 PicA12.Top = PanA12.Top - v_PicA
+                PTxA12.Top = PicA12.Top
                 TxtA12.Top = PanA12.Top - v_TxtA
                 BtnA12.Top = PanA12.Top - v_BtnA
                 ChkA12.Top = PanA12.Top - v_chk
                 StxA12.Top = PanA12.Top - v_chk
 
                 PanA13.Top = PanA12.Top + 24
-                PTxA13.Top = PicA13.Top
                 PicA13.Top = PanA13.Top - v_PicA
+                PTxA13.Top = PicA13.Top
                 TxtA13.Top = PanA13.Top - v_TxtA
                 BtnA13.Top = PanA13.Top - v_BtnA
                 ChkA13.Top = PanA13.Top - v_chk
                 StxA13.Top = PanA13.Top - v_chk
 
                 PanA14.Top = PanA13.Top + 24
-                PTxA14.Top = PicA14.Top
                 PicA14.Top = PanA14.Top - v_PicA
+                PTxA14.Top = PicA14.Top
                 TxtA14.Top = PanA14.Top - v_TxtA
                 BtnA14.Top = PanA14.Top - v_BtnA
                 ChkA14.Top = PanA14.Top - v_chk
                 StxA14.Top = PanA14.Top - v_chk
 
                 PanA15.Top = PanA14.Top + 24
-                PTxA15.Top = PicA15.Top
                 PicA15.Top = PanA15.Top - v_PicA
+                PTxA15.Top = PicA15.Top
                 TxtA15.Top = PanA15.Top - v_TxtA
                 BtnA15.Top = PanA15.Top - v_BtnA
                 ChkA15.Top = PanA15.Top - v_chk
                 StxA15.Top = PanA15.Top - v_chk
 
                 PanA16.Top = PanA15.Top + 24
-                PTxA16.Top = PicA16.Top
                 PicA16.Top = PanA16.Top - v_PicA
+                PTxA16.Top = PicA16.Top
                 TxtA16.Top = PanA16.Top - v_TxtA
                 BtnA16.Top = PanA16.Top - v_BtnA
                 ChkA16.Top = PanA16.Top - v_chk
                 StxA16.Top = PanA16.Top - v_chk
 
                 PanA17.Top = PanA16.Top + 24
-                PTxA17.Top = PicA17.Top
                 PicA17.Top = PanA17.Top - v_PicA
+                PTxA17.Top = PicA17.Top
                 TxtA17.Top = PanA17.Top - v_TxtA
                 BtnA17.Top = PanA17.Top - v_BtnA
                 ChkA17.Top = PanA17.Top - v_chk
                 StxA17.Top = PanA17.Top - v_chk
 
                 PanA18.Top = PanA17.Top + 24
-                PTxA18.Top = PicA18.Top
                 PicA18.Top = PanA18.Top - v_PicA
+                PTxA18.Top = PicA18.Top
                 TxtA18.Top = PanA18.Top - v_TxtA
                 BtnA18.Top = PanA18.Top - v_BtnA
                 ChkA18.Top = PanA18.Top - v_chk
                 StxA18.Top = PanA18.Top - v_chk
 
                 PanA19.Top = PanA18.Top + 24
-                PTxA19.Top = PicA19.Top
                 PicA19.Top = PanA19.Top - v_PicA
+                PTxA19.Top = PicA19.Top
                 TxtA19.Top = PanA19.Top - v_TxtA
                 BtnA19.Top = PanA19.Top - v_BtnA
                 ChkA19.Top = PanA19.Top - v_chk
                 StxA19.Top = PanA19.Top - v_chk
 
                 PanA20.Top = PanA19.Top + 24
-                PTxA20.Top = PicA20.Top
                 PicA20.Top = PanA20.Top - v_PicA
+                PTxA20.Top = PicA20.Top
                 TxtA20.Top = PanA20.Top - v_TxtA
                 BtnA20.Top = PanA20.Top - v_BtnA
                 ChkA20.Top = PanA20.Top - v_chk
                 StxA20.Top = PanA20.Top - v_chk
 
                 PanA21.Top = PanA20.Top + 24
-                PTxA21.Top = PicA21.Top
                 PicA21.Top = PanA21.Top - v_PicA
+                PTxA21.Top = PicA21.Top
                 TxtA21.Top = PanA21.Top - v_TxtA
                 BtnA21.Top = PanA21.Top - v_BtnA
                 ChkA21.Top = PanA21.Top - v_chk
                 StxA21.Top = PanA21.Top - v_chk
 
                 PanA22.Top = PanA21.Top + 24
-                PTxA22.Top = PicA22.Top
                 PicA22.Top = PanA22.Top - v_PicA
+                PTxA22.Top = PicA22.Top
                 TxtA22.Top = PanA22.Top - v_TxtA
                 BtnA22.Top = PanA22.Top - v_BtnA
                 ChkA22.Top = PanA22.Top - v_chk
                 StxA22.Top = PanA22.Top - v_chk
 
                 PanA23.Top = PanA22.Top + 24
-                PTxA23.Top = PicA23.Top
                 PicA23.Top = PanA23.Top - v_PicA
+                PTxA23.Top = PicA23.Top
                 TxtA23.Top = PanA23.Top - v_TxtA
                 BtnA23.Top = PanA23.Top - v_BtnA
                 ChkA23.Top = PanA23.Top - v_chk
@@ -1656,8 +1647,8 @@ Partial Public Class agenda
 
                 ' In case 9, PanA24 lands at v_PanA1 + 336, 14 steps of 24.
                 PanA24.Top = PanA23.Top + 24
-                PTxA24.Top = PicA24.Top
                 PicA24.Top = PanA24.Top - v_PicA
+                PTxA24.Top = PicA24.Top
                 TxtA24.Top = PanA24.Top - v_TxtA
                 BtnA24.Top = PanA24.Top - v_BtnA
                 ChkA24.Top = PanA24.Top - v_chk
@@ -1667,104 +1658,104 @@ Partial Public Class agenda
                 ' Row 11 is chosen here, rows 1 to 10 are left as they are, and 14 rows are
                 ' placed.
                 PanA11.Top = v_PanA1
-                PTxA11.Top = PicA11.Top
                 PicA11.Top = v_PanA1 - v_PicA
+                PTxA11.Top = PicA11.Top
                 TxtA11.Top = v_PanA1 - v_TxtA
                 BtnA11.Top = v_PanA1 - v_BtnA
                 ChkA11.Top = v_PanA1 - v_chk
                 StxA11.Top = v_PanA1 - v_chk
 
                 PanA12.Top = PanA11.Top + 24
-                PTxA12.Top = PicA12.Top
                 PicA12.Top = PanA12.Top - v_PicA
+                PTxA12.Top = PicA12.Top
                 TxtA12.Top = PanA12.Top - v_TxtA
                 BtnA12.Top = PanA12.Top - v_BtnA
                 ChkA12.Top = PanA12.Top - v_chk
                 StxA12.Top = PanA12.Top - v_chk
 
                 PanA13.Top = PanA12.Top + 24
-                PTxA13.Top = PicA13.Top
                 PicA13.Top = PanA13.Top - v_PicA
+                PTxA13.Top = PicA13.Top
                 TxtA13.Top = PanA13.Top - v_TxtA
                 BtnA13.Top = PanA13.Top - v_BtnA
                 ChkA13.Top = PanA13.Top - v_chk
                 StxA13.Top = PanA13.Top - v_chk
 
                 PanA14.Top = PanA13.Top + 24
-                PTxA14.Top = PicA14.Top
                 PicA14.Top = PanA14.Top - v_PicA
+                PTxA14.Top = PicA14.Top
                 TxtA14.Top = PanA14.Top - v_TxtA
                 BtnA14.Top = PanA14.Top - v_BtnA
                 ChkA14.Top = PanA14.Top - v_chk
                 StxA14.Top = PanA14.Top - v_chk
 
                 PanA15.Top = PanA14.Top + 24
-                PTxA15.Top = PicA15.Top
                 PicA15.Top = PanA15.Top - v_PicA
+                PTxA15.Top = PicA15.Top
                 TxtA15.Top = PanA15.Top - v_TxtA
                 BtnA15.Top = PanA15.Top - v_BtnA
                 ChkA15.Top = PanA15.Top - v_chk
                 StxA15.Top = PanA15.Top - v_chk
 
                 PanA16.Top = PanA15.Top + 24
-                PTxA16.Top = PicA16.Top
                 PicA16.Top = PanA16.Top - v_PicA
+                PTxA16.Top = PicA16.Top
                 TxtA16.Top = PanA16.Top - v_TxtA
                 BtnA16.Top = PanA16.Top - v_BtnA
                 ChkA16.Top = PanA16.Top - v_chk
                 StxA16.Top = PanA16.Top - v_chk
 
                 PanA17.Top = PanA16.Top + 24
-                PTxA17.Top = PicA17.Top
                 PicA17.Top = PanA17.Top - v_PicA
+                PTxA17.Top = PicA17.Top
                 TxtA17.Top = PanA17.Top - v_TxtA
                 BtnA17.Top = PanA17.Top - v_BtnA
                 ChkA17.Top = PanA17.Top - v_chk
                 StxA17.Top = PanA17.Top - v_chk
 
                 PanA18.Top = PanA17.Top + 24
-                PTxA18.Top = PicA18.Top
                 PicA18.Top = PanA18.Top - v_PicA
+                PTxA18.Top = PicA18.Top
                 TxtA18.Top = PanA18.Top - v_TxtA
                 BtnA18.Top = PanA18.Top - v_BtnA
                 ChkA18.Top = PanA18.Top - v_chk
                 StxA18.Top = PanA18.Top - v_chk
 
                 PanA19.Top = PanA18.Top + 24
-                PTxA19.Top = PicA19.Top
                 PicA19.Top = PanA19.Top - v_PicA
+                PTxA19.Top = PicA19.Top
                 TxtA19.Top = PanA19.Top - v_TxtA
                 BtnA19.Top = PanA19.Top - v_BtnA
                 ChkA19.Top = PanA19.Top - v_chk
                 StxA19.Top = PanA19.Top - v_chk
 
                 PanA20.Top = PanA19.Top + 24
-                PTxA20.Top = PicA20.Top
                 PicA20.Top = PanA20.Top - v_PicA
+                PTxA20.Top = PicA20.Top
                 TxtA20.Top = PanA20.Top - v_TxtA
                 BtnA20.Top = PanA20.Top - v_BtnA
                 ChkA20.Top = PanA20.Top - v_chk
                 StxA20.Top = PanA20.Top - v_chk
 
                 PanA21.Top = PanA20.Top + 24
-                PTxA21.Top = PicA21.Top
                 PicA21.Top = PanA21.Top - v_PicA
+                PTxA21.Top = PicA21.Top
                 TxtA21.Top = PanA21.Top - v_TxtA
                 BtnA21.Top = PanA21.Top - v_BtnA
                 ChkA21.Top = PanA21.Top - v_chk
                 StxA21.Top = PanA21.Top - v_chk
 
                 PanA22.Top = PanA21.Top + 24
-                PTxA22.Top = PicA22.Top
                 PicA22.Top = PanA22.Top - v_PicA
+                PTxA22.Top = PicA22.Top
                 TxtA22.Top = PanA22.Top - v_TxtA
                 BtnA22.Top = PanA22.Top - v_BtnA
                 ChkA22.Top = PanA22.Top - v_chk
                 StxA22.Top = PanA22.Top - v_chk
 
                 PanA23.Top = PanA22.Top + 24
-                PTxA23.Top = PicA23.Top
                 PicA23.Top = PanA23.Top - v_PicA
+                PTxA23.Top = PicA23.Top
                 TxtA23.Top = PanA23.Top - v_TxtA
                 BtnA23.Top = PanA23.Top - v_BtnA
                 ChkA23.Top = PanA23.Top - v_chk
@@ -1772,8 +1763,8 @@ Partial Public Class agenda
 
                 ' In case 10, PanA24 lands at v_PanA1 + 312, 13 steps of 24.
                 PanA24.Top = PanA23.Top + 24
-                PTxA24.Top = PicA24.Top
                 PicA24.Top = PanA24.Top - v_PicA
+                PTxA24.Top = PicA24.Top
                 TxtA24.Top = PanA24.Top - v_TxtA
                 BtnA24.Top = PanA24.Top - v_BtnA
                 ChkA24.Top = PanA24.Top - v_chk
@@ -1783,96 +1774,96 @@ Partial Public Class agenda
                 ' Row 12 is chosen here, rows 1 to 11 are left as they are, and 13 rows are
                 ' placed.
                 PanA12.Top = v_PanA1
-                PTxA12.Top = PicA12.Top
                 PicA12.Top = v_PanA1 - v_PicA
+                PTxA12.Top = PicA12.Top
                 TxtA12.Top = v_PanA1 - v_TxtA
                 BtnA12.Top = v_PanA1 - v_BtnA
                 ChkA12.Top = v_PanA1 - v_chk
                 StxA12.Top = v_PanA1 - v_chk
 
                 PanA13.Top = PanA12.Top + 24
-                PTxA13.Top = PicA13.Top
                 PicA13.Top = PanA13.Top - v_PicA
+                PTxA13.Top = PicA13.Top
                 TxtA13.Top = PanA13.Top - v_TxtA
                 BtnA13.Top = PanA13.Top - v_BtnA
                 ChkA13.Top = PanA13.Top - v_chk
                 StxA13.Top = PanA13.Top - v_chk
 
                 PanA14.Top = PanA13.Top + 24
-                PTxA14.Top = PicA14.Top
                 PicA14.Top = PanA14.Top - v_PicA
+                PTxA14.Top = PicA14.Top
                 TxtA14.Top = PanA14.Top - v_TxtA
                 BtnA14.Top = PanA14.Top - v_BtnA
                 ChkA14.Top = PanA14.Top - v_chk
                 StxA14.Top = PanA14.Top - v_chk
 
                 PanA15.Top = PanA14.Top + 24
-                PTxA15.Top = PicA15.Top
                 PicA15.Top = PanA15.Top - v_PicA
+                PTxA15.Top = PicA15.Top
                 TxtA15.Top = PanA15.Top - v_TxtA
                 BtnA15.Top = PanA15.Top - v_BtnA
                 ChkA15.Top = PanA15.Top - v_chk
                 StxA15.Top = PanA15.Top - v_chk
 
                 PanA16.Top = PanA15.Top + 24
-                PTxA16.Top = PicA16.Top
                 PicA16.Top = PanA16.Top - v_PicA
+                PTxA16.Top = PicA16.Top
                 TxtA16.Top = PanA16.Top - v_TxtA
                 BtnA16.Top = PanA16.Top - v_BtnA
                 ChkA16.Top = PanA16.Top - v_chk
                 StxA16.Top = PanA16.Top - v_chk
 
                 PanA17.Top = PanA16.Top + 24
-                PTxA17.Top = PicA17.Top
                 PicA17.Top = PanA17.Top - v_PicA
+                PTxA17.Top = PicA17.Top
                 TxtA17.Top = PanA17.Top - v_TxtA
                 BtnA17.Top = PanA17.Top - v_BtnA
                 ChkA17.Top = PanA17.Top - v_chk
                 StxA17.Top = PanA17.Top - v_chk
 
                 PanA18.Top = PanA17.Top + 24
-                PTxA18.Top = PicA18.Top
                 PicA18.Top = PanA18.Top - v_PicA
+                PTxA18.Top = PicA18.Top
                 TxtA18.Top = PanA18.Top - v_TxtA
                 BtnA18.Top = PanA18.Top - v_BtnA
                 ChkA18.Top = PanA18.Top - v_chk
                 StxA18.Top = PanA18.Top - v_chk
 
                 PanA19.Top = PanA18.Top + 24
-                PTxA19.Top = PicA19.Top
                 PicA19.Top = PanA19.Top - v_PicA
+                PTxA19.Top = PicA19.Top
                 TxtA19.Top = PanA19.Top - v_TxtA
                 BtnA19.Top = PanA19.Top - v_BtnA
                 ChkA19.Top = PanA19.Top - v_chk
                 StxA19.Top = PanA19.Top - v_chk
 
                 PanA20.Top = PanA19.Top + 24
-                PTxA20.Top = PicA20.Top
                 PicA20.Top = PanA20.Top - v_PicA
+                PTxA20.Top = PicA20.Top
                 TxtA20.Top = PanA20.Top - v_TxtA
                 BtnA20.Top = PanA20.Top - v_BtnA
                 ChkA20.Top = PanA20.Top - v_chk
                 StxA20.Top = PanA20.Top - v_chk
 
                 PanA21.Top = PanA20.Top + 24
-                PTxA21.Top = PicA21.Top
                 PicA21.Top = PanA21.Top - v_PicA
+                PTxA21.Top = PicA21.Top
                 TxtA21.Top = PanA21.Top - v_TxtA
                 BtnA21.Top = PanA21.Top - v_BtnA
                 ChkA21.Top = PanA21.Top - v_chk
                 StxA21.Top = PanA21.Top - v_chk
 
                 PanA22.Top = PanA21.Top + 24
-                PTxA22.Top = PicA22.Top
                 PicA22.Top = PanA22.Top - v_PicA
+                PTxA22.Top = PicA22.Top
                 TxtA22.Top = PanA22.Top - v_TxtA
                 BtnA22.Top = PanA22.Top - v_BtnA
                 ChkA22.Top = PanA22.Top - v_chk
                 StxA22.Top = PanA22.Top - v_chk
 
                 PanA23.Top = PanA22.Top + 24
-                PTxA23.Top = PicA23.Top
                 PicA23.Top = PanA23.Top - v_PicA
+                PTxA23.Top = PicA23.Top
                 TxtA23.Top = PanA23.Top - v_TxtA
                 BtnA23.Top = PanA23.Top - v_BtnA
                 ChkA23.Top = PanA23.Top - v_chk
@@ -1880,8 +1871,8 @@ Partial Public Class agenda
 
                 ' In case 11, PanA24 lands at v_PanA1 + 288, 12 steps of 24.
                 PanA24.Top = PanA23.Top + 24
-                PTxA24.Top = PicA24.Top
                 PicA24.Top = PanA24.Top - v_PicA
+                PTxA24.Top = PicA24.Top
                 TxtA24.Top = PanA24.Top - v_TxtA
                 BtnA24.Top = PanA24.Top - v_BtnA
                 ChkA24.Top = PanA24.Top - v_chk
@@ -1892,88 +1883,88 @@ Partial Public Class agenda
                 ' as they are and only 12 rows are placed. A value of 13 or more reaches no Case,
                 ' so rows 14 to 24 are never placed at v_PanA1.
                 PanA13.Top = v_PanA1
-                PTxA13.Top = PicA13.Top
                 PicA13.Top = v_PanA1 - v_PicA
+                PTxA13.Top = PicA13.Top
                 TxtA13.Top = v_PanA1 - v_TxtA
                 BtnA13.Top = v_PanA1 - v_BtnA
                 ChkA13.Top = v_PanA1 - v_chk
                 StxA13.Top = v_PanA1 - v_chk
 
                 PanA14.Top = PanA13.Top + 24
-                PTxA14.Top = PicA14.Top
                 PicA14.Top = PanA14.Top - v_PicA
+                PTxA14.Top = PicA14.Top
                 TxtA14.Top = PanA14.Top - v_TxtA
                 BtnA14.Top = PanA14.Top - v_BtnA
                 ChkA14.Top = PanA14.Top - v_chk
                 StxA14.Top = PanA14.Top - v_chk
 
                 PanA15.Top = PanA14.Top + 24
-                PTxA15.Top = PicA15.Top
                 PicA15.Top = PanA15.Top - v_PicA
+                PTxA15.Top = PicA15.Top
                 TxtA15.Top = PanA15.Top - v_TxtA
                 BtnA15.Top = PanA15.Top - v_BtnA
                 ChkA15.Top = PanA15.Top - v_chk
                 StxA15.Top = PanA15.Top - v_chk
 
                 PanA16.Top = PanA15.Top + 24
-                PTxA16.Top = PicA16.Top
                 PicA16.Top = PanA16.Top - v_PicA
+                PTxA16.Top = PicA16.Top
                 TxtA16.Top = PanA16.Top - v_TxtA
                 BtnA16.Top = PanA16.Top - v_BtnA
                 ChkA16.Top = PanA16.Top - v_chk
                 StxA16.Top = PanA16.Top - v_chk
 
                 PanA17.Top = PanA16.Top + 24
-                PTxA17.Top = PicA17.Top
                 PicA17.Top = PanA17.Top - v_PicA
+                PTxA17.Top = PicA17.Top
                 TxtA17.Top = PanA17.Top - v_TxtA
                 BtnA17.Top = PanA17.Top - v_BtnA
                 ChkA17.Top = PanA17.Top - v_chk
                 StxA17.Top = PanA17.Top - v_chk
 
                 PanA18.Top = PanA17.Top + 24
-                PTxA18.Top = PicA18.Top
                 PicA18.Top = PanA18.Top - v_PicA
+                PTxA18.Top = PicA18.Top
                 TxtA18.Top = PanA18.Top - v_TxtA
                 BtnA18.Top = PanA18.Top - v_BtnA
                 ChkA18.Top = PanA18.Top - v_chk
                 StxA18.Top = PanA18.Top - v_chk
 
                 PanA19.Top = PanA18.Top + 24
-                PTxA19.Top = PicA19.Top
                 PicA19.Top = PanA19.Top - v_PicA
+                PTxA19.Top = PicA19.Top
                 TxtA19.Top = PanA19.Top - v_TxtA
                 BtnA19.Top = PanA19.Top - v_BtnA
                 ChkA19.Top = PanA19.Top - v_chk
                 StxA19.Top = PanA19.Top - v_chk
 
                 PanA20.Top = PanA19.Top + 24
-                PTxA20.Top = PicA20.Top
                 PicA20.Top = PanA20.Top - v_PicA
+                PTxA20.Top = PicA20.Top
                 TxtA20.Top = PanA20.Top - v_TxtA
                 BtnA20.Top = PanA20.Top - v_BtnA
                 ChkA20.Top = PanA20.Top - v_chk
                 StxA20.Top = PanA20.Top - v_chk
 
                 PanA21.Top = PanA20.Top + 24
-                PTxA21.Top = PicA21.Top
                 PicA21.Top = PanA21.Top - v_PicA
+                PTxA21.Top = PicA21.Top
                 TxtA21.Top = PanA21.Top - v_TxtA
                 BtnA21.Top = PanA21.Top - v_BtnA
                 ChkA21.Top = PanA21.Top - v_chk
                 StxA21.Top = PanA21.Top - v_chk
 
                 PanA22.Top = PanA21.Top + 24
-                PTxA22.Top = PicA22.Top
                 PicA22.Top = PanA22.Top - v_PicA
+                PTxA22.Top = PicA22.Top
                 TxtA22.Top = PanA22.Top - v_TxtA
                 BtnA22.Top = PanA22.Top - v_BtnA
                 ChkA22.Top = PanA22.Top - v_chk
                 StxA22.Top = PanA22.Top - v_chk
 
                 PanA23.Top = PanA22.Top + 24
-                PTxA23.Top = PicA23.Top
                 PicA23.Top = PanA23.Top - v_PicA
+                PTxA23.Top = PicA23.Top
                 TxtA23.Top = PanA23.Top - v_TxtA
                 BtnA23.Top = PanA23.Top - v_BtnA
                 ChkA23.Top = PanA23.Top - v_chk
@@ -1982,8 +1973,8 @@ Partial Public Class agenda
                 ' In case 12, PanA24 lands at v_PanA1 + 264, 11 steps of 24. The placed panel Tops
                 ' then run from v_PanA1 to v_PanA1 + 264, the shortest span of any Case.
                 PanA24.Top = PanA23.Top + 24
-                PTxA24.Top = PicA24.Top
                 PicA24.Top = PanA24.Top - v_PicA
+                PTxA24.Top = PicA24.Top
                 TxtA24.Top = PanA24.Top - v_TxtA
                 BtnA24.Top = PanA24.Top - v_BtnA
                 ChkA24.Top = PanA24.Top - v_chk
