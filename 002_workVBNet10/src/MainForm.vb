@@ -108,6 +108,7 @@ Public Class mainform
         ' A new instance each time, so every call starts from a fresh calculator.
         Dim fcal As New calculator
         fcal.ShowDialog()
+        fcal.Dispose()
     End Sub
 
     Private Sub Menubooknote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menubooknote.Click

@@ -7,9 +7,10 @@ Partial Public Class agenda
     ''' before any image is touched.
     ''' </summary>
     Private Sub pic_taskprirority(ByVal v_PictureBox As PictureBox, ByVal v_vrec As Integer)
-        ' If the taskprirority value is anything other than exactly "H", "N" or "L", no branch
-        ' runs. The picture box then keeps whatever image it had before, so a row reused for
-        ' another task can still show the earlier task's icon.
+        ' The previous icon is released first. If the taskprirority value is anything other than
+        ' exactly "H", "N" or "L", no branch runs and the picture box stays empty.
+        If v_PictureBox.Image IsNot Nothing Then v_PictureBox.Image.Dispose()
+        v_PictureBox.Image = Nothing
         If vdset1.Tables("agenda").Rows(v_vrec).Item("taskprirority") = "H" Then
             ' Image.FromFile throws if the bitmap file is missing. It also keeps the file locked for
             ' as long as the loaded image is alive.

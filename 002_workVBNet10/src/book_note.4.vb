@@ -393,7 +393,9 @@ Partial Class book_note
                 If System.IO.File.Exists(editphoto_photo.Text.Trim) = True Then
 
                     Panel_photo.BorderStyle = BorderStyle.None
-                    ' Bitmap.FromFile keeps the file open for as long as the image exists.
+                    ' Bitmap.FromFile keeps the file open for as long as the image exists, so the
+                    ' previous record's image is released first.
+                    If Pic_photo.Image IsNot Nothing Then Pic_photo.Image.Dispose()
                     Pic_photo.Image = Bitmap.FromFile(editphoto_photo.Text.Trim)
                     ' The picture is centred in the panel. For example, a panel 200 wide and a
                     ' picture 150 wide give Left 25. The Double result of / is rounded when
@@ -416,6 +418,7 @@ Partial Class book_note
                 End If
             Else
 LblNothing:
+                If Pic_photo.Image IsNot Nothing Then Pic_photo.Image.Dispose()
                 Pic_photo.Image = Nothing
                 Panel_photo.BorderStyle = BorderStyle.FixedSingle
                 If mbeditflag = True Then
@@ -509,6 +512,7 @@ LblNothing:
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             newimage = OpenFileDialog1.FileName
             Panel_photo.BorderStyle = BorderStyle.None
+            If Pic_photo.Image IsNot Nothing Then Pic_photo.Image.Dispose()
             Pic_photo.Image = Bitmap.FromFile(OpenFileDialog1.FileName)
             Pic_photo.Left = (Panel_photo.Width - Pic_photo.Width) / 2
             Pic_photo.Top = (Panel_photo.Height - Pic_photo.Height) / 2

@@ -30,9 +30,6 @@ Public Class calculator
     Private mAllowBackSpace As Boolean
     Private FirstFlag As Boolean
     Private Sub calculator_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        'Form----------------------
-        Me.Width = (ListBox1.Left + Calc6.Left * (1.0 / 2))
-
         'Btndetail　-------------------
         Btndetail.Text = "detail"
         Btndetail.Left = CalcCan.Left
@@ -41,6 +38,9 @@ Public Class calculator
         'Listbox　位置変更　-------------------
         ListBox1.Top = CalcField.Top + (CalcBS.Top + CalcBS.Height - CalcField.Top) / 2 - ListBox1.Height / 2
         ListBox1.Left = CalcCan.Left + CalcCan.Width + Calc6.Left * (5.0 / 4)
+
+        'Form----------------------
+        Me.Width = (ListBox1.Left + Calc6.Left * (1.0 / 2))
     End Sub
     Private Sub calculator_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
 
