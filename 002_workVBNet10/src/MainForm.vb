@@ -83,7 +83,7 @@ Public Class mainform
         Panel1.Visible = False
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ltimer.Text = DateTime.Now.ToLongTimeString.ToString
+        ltimer.Text = DateTime.Now.ToLongTimeString
 
     End Sub
     ''' <summary>

@@ -1502,7 +1502,6 @@ Partial Class agenda
                 ChkB24.Top = PanB24.Top - v_chk
                 StxB24.Top = PanB24.Top - v_chk
         End Select
-        Dim ua As Integer
 
     End Sub
 

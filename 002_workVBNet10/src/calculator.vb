@@ -133,7 +133,6 @@ Public Class calculator
     Private Sub CalcRes_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalcRes.Click
         Dim minus As String = "-"
 
-        Dim newOp As String
         Dim i As Integer
 
         mAllowBackSpace = False
@@ -159,9 +158,8 @@ Public Class calculator
             ' operand so the next operator chains from the result.
             Case 2
                 mOp2 = Double.Parse(CalcField.Text)
-                newOp = mOpFlag
 
-                Select Case newOp
+                Select Case mOpFlag
                     Case "+"
                         mOp1 = mOp1 + mOp2
                     Case "-"
