@@ -303,7 +303,7 @@ Public Class calculator
             End If
 
             ' Deleting the last digit of "-5" would leave a bare sign, so it becomes "0" instead.
-            If bsVal = "-" Then
+            If bsVal = mMinus Then
                 bsVal = "0"
             End If
 
