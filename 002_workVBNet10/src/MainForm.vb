@@ -37,15 +37,15 @@ Public Class mainform
         Pic_intro.Left = Pic_calculator.Left
         Pic_about.Left = Pic_calculator.Left
 
-        Dim a As Integer
+        Dim spacing As Integer
         ' Spreads the five equal-height pictures with equal gaps. For example, a panel 440 high
-        ' with pictures 74 high gives a = (440 - 370) / 7 = 10, rounded to Integer.
-        a = (Panel11.Height - (Pic_calculator.Height * 5)) / 7
-        Pic_calculator.Top = a
-        Pic_booknote.Top = (Pic_calculator.Top + Pic_calculator.Height) + a
-        Pic_agenda.Top = (Pic_booknote.Top + Pic_booknote.Height) + a
-        Pic_intro.Top = Pic_agenda.Top + Pic_agenda.Height + a
-        Pic_about.Top = Pic_intro.Top + Pic_intro.Height + a
+        ' with pictures 74 high gives spacing = (440 - 370) / 7 = 10, rounded to Integer.
+        spacing = (Panel11.Height - (Pic_calculator.Height * 5)) / 7
+        Pic_calculator.Top = spacing
+        Pic_booknote.Top = (Pic_calculator.Top + Pic_calculator.Height) + spacing
+        Pic_agenda.Top = (Pic_booknote.Top + Pic_booknote.Height) + spacing
+        Pic_intro.Top = Pic_agenda.Top + Pic_agenda.Height + spacing
+        Pic_about.Top = Pic_intro.Top + Pic_intro.Height + spacing
         Lrbt.Visible = True
         ltimer.Visible = True
         ltimer.BringToFront()

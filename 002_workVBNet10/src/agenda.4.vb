@@ -79,20 +79,20 @@ Partial Public Class agenda
         cmb_correspond.Items.Clear()
         If vdset1.Tables("agenda") Is Nothing Then Exit Sub
         If vdset1.Tables("agenda").Rows.Count > 0 Then
-            For i_1 As Integer = 0 To vdset1.Tables("agenda").Rows.Count - 1
+            For i As Integer = 0 To vdset1.Tables("agenda").Rows.Count - 1
                 ' A v_currentyear of 1 limits the list to this year, and a current_month of 1
                 ' limits it to this month. Any other value means no limit on that part.
                 Select Case v_currentyear
                     Case 1
                         Select Case current_month
                             Case 1
-                                If Trim(vdset1.Tables("agenda").Rows(i_1)("ondate_y")) = Trim(Format(Date.Now, "yyyy")) And Trim(vdset1.Tables("agenda").Rows(i_1)("ondate_m")) = Trim(Format(Date.Now, "MM")) Then
+                                If Trim(vdset1.Tables("agenda").Rows(i)("ondate_y")) = Trim(Format(Date.Now, "yyyy")) And Trim(vdset1.Tables("agenda").Rows(i)("ondate_m")) = Trim(Format(Date.Now, "MM")) Then
                                     ' "M/d/yyyy" drops leading zeros from month and day.
-                                    cmb_correspond.Items.Add(Format(vdset1.Tables("agenda").Rows(i_1)("ondate"), "M/d/yyyy"))
+                                    cmb_correspond.Items.Add(Format(vdset1.Tables("agenda").Rows(i)("ondate"), "M/d/yyyy"))
                                 End If
                             Case Else
-                                If vdset1.Tables("agenda").Rows(i_1)("ondate_y") = Format(Date.Now, "yyyy") Then
-                                    cmb_correspond.Items.Add(Format(vdset1.Tables("agenda").Rows(i_1)("ondate"), "M/d/yyyy"))
+                                If vdset1.Tables("agenda").Rows(i)("ondate_y") = Format(Date.Now, "yyyy") Then
+                                    cmb_correspond.Items.Add(Format(vdset1.Tables("agenda").Rows(i)("ondate"), "M/d/yyyy"))
                                 End If
                         End Select
 
@@ -102,12 +102,12 @@ Partial Public Class agenda
                                 ' Without the year limit this matches the month in every year.
                                 ' "MM" is zero-padded, so ondate_m must hold the same two-digit
                                 ' form to match.
-                                If vdset1.Tables("agenda").Rows(i_1)("ondate_m") = Format(Date.Now, "MM") Then
-                                    cmb_correspond.Items.Add(Format(vdset1.Tables("agenda").Rows(i_1)("ondate"), "M/d/yyyy"))
+                                If vdset1.Tables("agenda").Rows(i)("ondate_m") = Format(Date.Now, "MM") Then
+                                    cmb_correspond.Items.Add(Format(vdset1.Tables("agenda").Rows(i)("ondate"), "M/d/yyyy"))
                                 End If
 
                             Case Else
-                                cmb_correspond.Items.Add(Format(vdset1.Tables("agenda").Rows(i_1)("ondate"), "M/d/yyyy"))
+                                cmb_correspond.Items.Add(Format(vdset1.Tables("agenda").Rows(i)("ondate"), "M/d/yyyy"))
                         End Select
                 End Select
             Next

@@ -300,9 +300,9 @@ Partial Public Class agenda
             dbConnection.Close()
         End Try
     End Sub
-    Private Sub Sub_Update1(ByVal v__type As String, ByVal v__record As Integer)
+    Private Sub Sub_Update1(ByVal v_type As String, ByVal v_record As Integer)
         Try
-            sub_updateDSet(v__type, v__record)
+            sub_updateDSet(v_type, v_record)
         Catch exc As Exception
             MessageBox.Show(exc.Message)
         End Try

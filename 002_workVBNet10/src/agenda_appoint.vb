@@ -142,7 +142,7 @@ Public Class agenda_appoint
     ''' v_field selects the query: "name" fills the name list, "first" the first/father list for one
     ''' name, "detail" one contact. Each call replaces vSelect and vDset.
     ''' </summary>
-    Private Sub sub_load(ByVal v_field As String, ByVal v_fieldname As String)
+    Private Sub sub_load(ByVal v_field As String, ByVal v_fieldvalue As String)
         Dim v_where As String = ""
         Dim v_val As Integer
         Select Case v_field
@@ -158,11 +158,11 @@ Public Class agenda_appoint
                 vSelect = New OleDbCommand("SELECT bookid, name, first_name, father_name FROM book" & v_where & "  ORDER BY first_name, father_name")
                 ' OLE DB binds "?" markers by position, so the order of the parameters matters,
                 ' not their names.
-                vSelect.Parameters.AddWithValue("name", v_fieldname)
+                vSelect.Parameters.AddWithValue("name", v_fieldvalue)
             Case "detail"
                 ' Val turns an empty or non-numeric id into 0, so the query then asks for bookid =
                 ' 0.
-                v_val = Val(v_fieldname)
+                v_val = Val(v_fieldvalue)
                 v_where = " WHERE (bookid = " & v_val & ")"
                 vSelect = New OleDbCommand("SELECT bookid, city, civil_status, country, email, father_name, first_name, homephone, mobilephone, name, sex, web, workphone FROM book" & v_where)
         End Select

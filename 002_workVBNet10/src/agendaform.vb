@@ -29,10 +29,10 @@ Partial Public Class agenda
     End Sub
     ''' <summary>
     ''' Shows or hides every control of one row together, so a row is never left half visible.
-    ''' v_serialno is one-based, from 1 to 24. Any other number, or an entry type other than "T" or
+    ''' v_row is one-based, from 1 to 24. Any other number, or an entry type other than "T" or
     ''' "A", changes nothing and raises no error.
     ''' </summary>
-    Private Sub sub_visible(ByVal bval As Boolean, ByVal v_serialno As Integer, ByVal v_entrytype As String)
+    Private Sub sub_visible(ByVal bval As Boolean, ByVal v_row As Integer, ByVal v_entrytype As String)
         Select Case v_entrytype
             ' Task rows use the A-suffixed controls, seven per row. These include the PicA picture
             ' box that pic_taskprirority fills and the PTxA control.
@@ -40,7 +40,7 @@ Partial Public Class agenda
                 ' Each row number maps to its own fixed set of designer controls. Adding a 25th
                 ' row needs new controls and a new Case here and in the "A" branch. Without them,
                 ' that row number is silently ignored.
-                Select Case v_serialno
+                Select Case v_row
                     Case 1
                         Me.PTxA1.Visible = bval
                         Me.PicA1.Visible = bval
@@ -240,7 +240,7 @@ Partial Public Class agenda
                 ' Row numbers follow the same one-to-24 range as the task list, and the two lists
                 ' are switched independently. Hiding row 3 of one list leaves row 3 of the other
                 ' unchanged.
-                Select Case v_serialno
+                Select Case v_row
                     Case 1
                         Me.TxtC1.Visible = bval
                         Me.TxtB1.Visible = bval
