@@ -201,7 +201,7 @@ Partial Public Class agenda
         ChkA23.Left = ChkA1.Left
         ChkA24.Left = ChkA1.Left
 
-        ' The StxA labels share the checkbox column's Left, not a column of their own.
+        ' The StxA boxes share the checkbox column's Left, not a column of their own.
         StxA1.Left = ChkA1.Left
         StxA2.Left = ChkA1.Left
         StxA3.Left = ChkA1.Left

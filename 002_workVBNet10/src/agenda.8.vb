@@ -354,13 +354,13 @@ Partial Public Class agenda
     End Sub
 
     Private Sub sub_chkA(ByVal v_ChekBox As CheckBox, ByVal str_serialno As String)
-        ' Ticking or unticking a task cancels any appointment selection and disables the
-        ' appointment delete button.
+        ' Ticking or unticking a task disables the appointment delete button and, when all
+        ' appointments were ticked at once, cancels that selection.
         If Btn_delappoint.Enabled = True Then Btn_delappoint.Enabled = False
         If ChkBAll.Checked = True Then
             ChkBAll.Checked = False : list_chkappoint.Items.Clear()
         End If
-        ' Changes on a hidden box leave the list and the buttons untouched.
+        ' Changes on a hidden box leave the task list and the task buttons untouched.
         If v_ChekBox.Visible = True Then
             Select Case v_ChekBox.Checked
                 Case True

@@ -147,9 +147,9 @@ Partial Public Class agenda
     End Sub
 
     ''' <summary>
-    ''' Keeps list_chkappoint in step with the appointment check boxes. Selecting an appointment
-    ''' clears any task selection and disables task deletion, so only one kind of entry is selected
-    ''' at a time. Hidden boxes are ignored.
+    ''' Keeps list_chkappoint in step with the appointment check boxes. Any change disables task
+    ''' deletion and, when all tasks were ticked at once, cancels that selection. A hidden box
+    ''' leaves list_chkappoint as it is.
     ''' </summary>
     Private Sub sub_chkB(ByVal v_ChekBox As CheckBox, ByVal str_serialno As String)
         Dim i As Integer

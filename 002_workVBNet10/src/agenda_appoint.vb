@@ -358,7 +358,7 @@ Public Class agenda_appoint
                 MsgBox("name value or first and father value, empty ... not available", MsgBoxStyle.Information, Title)
             End If
             ' Runs after the Select above, whatever the contact check decided. Edit saves
-            ' description and date only; the contact is not changed.
+            ' description, date and time; the contact is not changed.
             Select Case appoint_type
                 Case "edit"
                     appoint_flag = True

@@ -4,7 +4,7 @@ Partial Public Class agenda
     ''' <summary>
     ''' Sets the priority icon for one task row. v_vrec is a zero-based index into the rows of the
     ''' "agenda" table in vdset1, so 0 reads the first row. An index at or past the row count throws
-    ''' before any image is touched.
+    ''' after the previous icon has been released, leaving the picture box empty.
     ''' </summary>
     Private Sub pic_taskprirority(ByVal v_PictureBox As PictureBox, ByVal v_vrec As Integer)
         ' The previous icon is released first. If the taskprirority value is anything other than

@@ -220,7 +220,7 @@ Public Class calculator
         ' "+", "-", "*", "/" and "=" captions exactly.
         mOpFlag = ctlButton.Text
 
-        ' Writes the header only on the first operator press after Cancel or CE.
+        ' Writes the header only on the first operator press after the form is activated, Cancel or CE.
         If FirstFlag = True Then
             ListBox1.Items.Add(" .......... new operation ..........")
             If mNumOps = 1 Then
