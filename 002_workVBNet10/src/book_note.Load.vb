@@ -5,7 +5,7 @@ Partial Public Class book_note
         ' Moves the box wholly above its container's top edge, so it stays on the form but is
         ' never visible.
         editphoto_photo.Top = -editphoto_photo.Height
-        ' Integer division by "/" gives a Double that is rounded on assignment. For example, (100
+        ' Dividing integers with "/" gives a Double that is rounded on assignment. For example, (100
         ' - 41) / 2 = 29.5 becomes 30.
         Panel21.Top = (Panel2.Height - Panel21.Height) / 2
         Panel22.Left = (Panel21.Width - Panel22.Width) / 2
@@ -43,7 +43,7 @@ Partial Public Class book_note
         Pic_line02.Width = Pic_line01.Width
         Pic_line02.Left = Pic_line01.Left
 
-        ' Panel43.Top must already be set above; Panel3 ends 8 pixels before it.
+        ' Panel43.Top must already be set above; starting at 4, Panel3 ends 4 pixels above it.
         Panel3.Height = Panel43.Top - 8
         Panel3.Top = 4
         Pic_book.Left = (Panel3.Width - Pic_book.Width) / 2

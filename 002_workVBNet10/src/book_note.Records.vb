@@ -8,7 +8,8 @@ Partial Class book_note
         Me.da.SelectCommand = Me.OleDbSCommand
         Me.da.UpdateCommand = Me.OleDbUCommand
         ' The adapter's default source table "Table" is mapped to "book", and each column maps to
-        ' the same name. Columns missing from this list are not carried by Update.
+        ' the same name. Fill and Update below name "book" as the source table, so this mapping is
+        ' not consulted.
         Me.da.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "book", New System.Data.Common.DataColumnMapping() {New System.Data.Common.DataColumnMapping("address1", "address1"), New System.Data.Common.DataColumnMapping("address2", "address2"), New System.Data.Common.DataColumnMapping("alternativePhone", "alternativePhone"), New System.Data.Common.DataColumnMapping("birth", "birth"), New System.Data.Common.DataColumnMapping("birth_d", "birth_d"), New System.Data.Common.DataColumnMapping("birth_m", "birth_m"), New System.Data.Common.DataColumnMapping("birth_y", "birth_y"), New System.Data.Common.DataColumnMapping("bookid", "bookid"), New System.Data.Common.DataColumnMapping("city", "city"), New System.Data.Common.DataColumnMapping("civil_status", "civil_status"), New System.Data.Common.DataColumnMapping("country", "country"), New System.Data.Common.DataColumnMapping("email", "email"), New System.Data.Common.DataColumnMapping("father_name", "father_name"), New System.Data.Common.DataColumnMapping("fax", "fax"), New System.Data.Common.DataColumnMapping("first_name", "first_name"), New System.Data.Common.DataColumnMapping("function", "function"), New System.Data.Common.DataColumnMapping("homephone", "homephone"), New System.Data.Common.DataColumnMapping("mobilephone", "mobilephone"), New System.Data.Common.DataColumnMapping("name", "name"), New System.Data.Common.DataColumnMapping("originalfirst_name", "originalfirst_name"), New System.Data.Common.DataColumnMapping("Photo", "Photo"), New System.Data.Common.DataColumnMapping("post-office_box", "post-office_box"), New System.Data.Common.DataColumnMapping("sex", "sex"), New System.Data.Common.DataColumnMapping("web", "web"), New System.Data.Common.DataColumnMapping("workphone", "workphone")})})
 
     End Sub
@@ -558,8 +559,8 @@ LblNothing:
 
     Private Sub sub_Searchedit()
 
-        ' Every toolbar button, including Save and Cancel, stays disabled while the search form is
-        ' open.
+        ' Every toolbar button but search and close, Save and Cancel included, stays disabled while
+        ' the search form is open.
         NavigationFP(False)
         NavigationNL(False)
         Enabled_AMS(False)
@@ -648,7 +649,6 @@ LblNothing:
     Private Sub sub_updateok(ByVal v_name As String, ByVal v_first As String, ByVal v_father As String)
 
         Dim vwhere As String = ""
-        Dim vstrsql2 As String = ""
 
         vwhere = " WHERE ((name = ?) And (originalfirst_name = ?) " & _
                  " And (father_name = ?))"
